@@ -1,0 +1,179 @@
+Partial Public Class Pencil
+    Inherits Form
+
+    '===== Main calculations ========
+    Private Sub CommitSuggestion()
+
+        ' This runs only while send is set, and UpdateLabelVisibility clears send when there is no
+        ' input.
+        If send Then
+            t2State = My.Settings.t2State
+            send = My.Settings.send
+            hideLabels()
+
+            wordSuggest = My.Settings.wordSuggest
+            ' The text to type is the converted preview followed by the last letter.
+            _composedText = displaySuggest.Text & lastLetter
+
+            'move to the page1 when search text box is clicked 
+            If modeIndicator.Text = rgb.全 Then
+                t2State = My.Settings.searchbox
+            Else
+                If encodeLetters = True Then
+
+                    Dim i As Integer
+                    ' Erase the typed letters plus deleteNoOfTimes extra keys. For example, "amma
+                    ' " trims to 4, and with a setting of 1 that sends 5 backspaces. SendWait
+                    ' blocks until each key is handled, so the erasing finishes before the
+                    ' converted text is sent.
+                    For i = 1 To displayMain.Text.Trim().Length + My.Settings.deleteNoOfTimes
+                        SendKeys.SendWait("{BACKSPACE}")
+                    Next
+                ElseIf _composedText.Contains("()") = True Then
+                    Dim i As Integer
+                    For i = 1 To displayMain.Text.Trim().Length + My.Settings.deleteNoOfTimes
+                        SendKeys.SendWait("{BACKSPACE}")
+                    Next
+                Else
+                    ' Without encoding or "()", only one character is erased.
+                    SendKeys.Send("{BACKSPACE}")
+                End If
+
+
+                'The following inputs are replaced with FM Abhaya unicode codes
+
+                'replace semi cons in FM Abhaya
+                If check = My.Settings.Unicode Then
+                    ' In Unicode mode all five long forms are replaced every time, not only the
+                    ' first match.
+                    _composedText = _composedText.Replace(rgb.long1, rgb.hal1)
+                    _composedText = _composedText.Replace(rgb.long2, rgb.hal2)
+                    _composedText = _composedText.Replace(rgb.long3, rgb.hal3)
+                    _composedText = _composedText.Replace(rgb.long4, rgb.hal4)
+                    _composedText = _composedText.Replace(rgb.long5, rgb.hal5)
+
+                ElseIf check = My.Settings.ASCII Then
+
+                    ' Because this is an ElseIf chain, only the first matching pattern is replaced
+                    ' on each commit. Changing the order changes which replacement wins.
+                    If _composedText.Contains("\oa") = True Then
+                        _composedText = _composedText.Replace("\oa", "\oas")
+                    ElseIf _composedText.Contains(rgb.long1) = True Then
+                        _composedText = _composedText.Replace(rgb.long1, rgb.hal1)
+                    ElseIf _composedText.Contains("QW") = True Then
+                        _composedText = _composedText.Replace("QW", "Qh")
+                    End If
+
+                    'replace bk, bkv bkv with fm Abhaya codes
+                    If _composedText.Contains(rgb.bk) = True Then
+                        _composedText = _composedText.Replace(rgb.bk, rgb.dk)
+                    ElseIf _composedText.Contains(rgb.bkv) = True Then
+                        _composedText = _composedText.Replace(rgb.bkv, rgb.dkv)
+                    ElseIf _composedText.Contains(rgb.famu) = True Then
+                        _composedText = _composedText.Replace(rgb.famu, rgb.fabha)
+                    End If
+
+                    ' The same rule holds here: only the first match in this group is replaced.
+                    If _composedText.Contains(rgb.f) = True Then
+                        _composedText = _composedText.Replace(rgb.f, rgb.f2)
+                    ElseIf _composedText.Contains(rgb.famuu) = True Then
+                        _composedText = _composedText.Replace(rgb.famuu, rgb.ababa)
+                    ElseIf _composedText.Contains(rgb.fmu) = True Then
+                        _composedText = _composedText.Replace(rgb.fmu, rgb.fmuu1)
+                    End If
+
+                    ' These replacements always run in ASCII mode, whatever the chains above
+                    ' matched.
+                    _composedText = _composedText.Replace(rgb.long2, rgb.hal2)
+                    _composedText = _composedText.Replace(rgb.long3, rgb.hal3)
+                    _composedText = _composedText.Replace(rgb.long4, rgb.hal4)
+                    _composedText = _composedText.Replace(rgb.long5, rgb.hal5)
+                End If
+                'replace enter key with enter
+                If enterKey = True Then
+                    enterKey = My.Settings.enterKey
+                    ' With the enter key, rgb.Space is stripped before sending. enterKey is then
+                    ' reset from settings so this applies only once.
+                    _composedText = _composedText.Replace(rgb.Space, "")
+                End If
+
+                ' SendKeys reads +, ^, %, ~, braces and parentheses as key codes, not as literal
+                ' text.
+                SendKeys.Send(_composedText)
+                t2State = My.Settings.t2State
+            End If
+
+            'delete predictive words if new word is Typed
+            If My.Settings.wordSuggest = True Then
+                wordSuggest = My.Settings.deletePrediction
+            Else
+                wordSuggest = My.Settings.deletePrediction
+            End If
+
+            _composedText = ""
+            displaySecondary.Text = ""
+            displayMain.Text = ""
+            labelPanel.Visible = My.Settings.hideCI
+            displaySuggest.Text = ""
+
+            pageA.Page0.displaySecondary.Clear()
+            pageA.Page0.displaySuggest.Text = ""
+            FlushMemory()
+        End If
+
+    End Sub
+
+    'Encoding main calculations
+    Private Sub ApplyFontAndConvert()
+        ' With empty input the preview is left as it was.
+        If displaySecondary.Text <> "" Then
+
+            If modeIndicator.Text = rgb.全 Then
+                t2State = My.Settings.searchbox
+                If displaySuggest.Font.FontFamily.Equals(_defaultFont.FontFamily) = False Then displaySuggest.Font = _defaultFont
+                displaySuggest.Text = displaySecondary.Text & rgb.Space
+            ElseIf check = My.Settings.ASCII Then
+
+                ' The font is set only when the family differs. The labels follow it only on such
+                ' a switch.
+                If displaySuggest.Font.FontFamily.Equals(_secondaryFont.FontFamily) = False Then
+                    displaySuggest.Font = _secondaryFont
+                    labelQWERTY2.Font = _secondaryFont
+                    labelPTK2.Font = _secondaryFont
+                    labelADDHCHEH2.Font = _secondaryFont
+                    labelQWERTY3.Font = _secondaryFont
+                    labelKBDD2.Font = _secondaryFont
+                    labelquestion2.Font = _secondaryFont
+                End If
+                displaySuggest.Text = _office.sinhala(displaySecondary.Text)
+            ElseIf check = My.Settings.Unicode Then
+                If displaySuggest.Font.FontFamily.Equals(_tertiaryFont.FontFamily) = False Then
+                    displaySuggest.Font = _tertiaryFont
+                    labelQWERTY2.Font = _tertiaryFont
+                    labelPTK2.Font = _tertiaryFont
+                    labelADDHCHEH2.Font = _tertiaryFont
+                    labelQWERTY3.Font = _tertiaryFont
+                    labelKBDD2.Font = _tertiaryFont
+                    labelquestion2.Font = _tertiaryFont
+                End If
+
+                displaySuggest.Text = _converter.unicode(displaySecondary.Text)
+            End If
+        End If
+
+    End Sub
+
+    'After calculation
+    Private Sub UpdateLabelVisibility()
+        If displaySecondary.Text = "" Or displaySecondary.Text = rgb.Space Then
+            If labelPanel.Visible = True Then
+                hideLabels()
+                labelPanel.Visible = False
+            End If
+            send = False
+        ElseIf displaySecondary.Text = "" And labelPanel.Visible = True Then
+            labelPanel.Visible = False
+        End If
+    End Sub
+
+End Class

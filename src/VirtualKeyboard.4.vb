@@ -1,0 +1,70 @@
+Partial Public Class VirtualKeyboard
+    Inherits Form
+
+    ''' <summary>
+    ''' Wired to MouseMove, not Click, so this runs on every pointer movement over the key. Each of
+    ''' the eleven key handlers passes its own control and a string-table entry to checkKeyPress.
+    ''' </summary>
+    Private Sub OnVirtualKey1Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey1.MouseMove
+        checkKeyPress(VirtualKey1, App.StringTable.ReadString(41420))
+    End Sub
+
+    Private Sub OnVirtualKey2Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey2.MouseMove
+        checkKeyPress(VirtualKey2, App.StringTable.ReadString(41431))
+    End Sub
+
+    Private Sub OnVirtualKey3Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey3.MouseMove
+        checkKeyPress(VirtualKey3, App.StringTable.ReadString(41440))
+    End Sub
+
+    Private Sub OnVirtualKey4Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey4.MouseMove
+        checkKeyPress(VirtualKey4, App.StringTable.ReadString(41449))
+    End Sub
+
+    Private Sub OnVirtualKey5Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey5.MouseMove
+        checkKeyPress(VirtualKey5, App.StringTable.ReadString(41458))
+    End Sub
+
+    Private Sub OnVirtualKey6Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey6.MouseMove
+        checkKeyPress(VirtualKey6, App.StringTable.ReadString(41473))
+    End Sub
+
+    Private Sub OnVirtualKey7Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey7.MouseMove
+        checkKeyPress(VirtualKey7, App.StringTable.ReadString(41484))
+    End Sub
+
+    Private Sub OnVirtualKey8Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey8.MouseMove
+        checkKeyPress(VirtualKey8, App.StringTable.ReadString(41495))
+    End Sub
+
+    Private Sub OnVirtualKey9Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey9.MouseMove
+        checkKeyPress(VirtualKey9, App.StringTable.ReadString(41504))
+    End Sub
+
+    Private Sub OnVirtualKey10Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey10.MouseMove
+        checkKeyPress(VirtualKey10, App.StringTable.ReadString(41513))
+    End Sub
+
+    Private Sub OnVirtualKey11Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey11.MouseMove
+        checkKeyPress(VirtualKey11, App.StringTable.ReadString(41522))
+    End Sub
+
+    Private Sub OnBackspaceClick(ByVal sender As Object, ByVal e As EventArgs) Handles BackspaceButton.Click
+        ' The non-empty test is turned into 1 or 0 and compared with stored values, so whether the
+        ' deletion runs depends on that stored data.
+        If If(If(tbSearch.Text <> "", 1, 0) = App.EmbeddedData.ReadInt32(16884), 1, 0) = App.EmbeddedData.ReadInt32(16888) Then
+            ' The start index is Length minus a stored count. String.Remove throws
+            ' ArgumentOutOfRangeException if that index or the length goes past the text.
+            tbSearch.Text = tbSearch.Text.Remove(tbSearch.Text.Length - App.EmbeddedData.ReadInt32(16892), App.EmbeddedData.ReadInt32(16896))
+        End If
+    End Sub
+
+    Private Sub OnClearClick(ByVal sender As Object, ByVal e As EventArgs) Handles ClearButton.Click
+        ' This box and the search screen's search, category and name fields are all emptied.
+        tbSearch.Text = ""
+        App.HostModule.Forms.SearchForm.tbSearch.Text = ""
+        App.HostModule.Forms.SearchForm.tKategorie.Text = ""
+        App.HostModule.Forms.SearchForm.tName.Text = ""
+    End Sub
+
+End Class
