@@ -5,4 +5,9 @@ Partial Public Class Office
     Private businessTierName As String
     Private dataTierName As String
     Private userInterfaceTierName As String
+
+    ' Singlish to the FM Abhaya (Wijesekara) codes.
+    Public Function sinhala(text As String) As String
+        Return ConvertSinglish.Convert(text, True)
+    End Function
 End Class
