@@ -1,0 +1,4 @@
+' Flags of the program.
+Module fsh
+    Public checkMenu As Boolean
+End Module
