@@ -16,7 +16,7 @@ Partial Public Class VirtualKeyboard
     ''' <summary>
     ''' Sets the opacity to zero, then closes the form.
     ''' </summary>
-    Private Sub FadeOut(ByVal sender As Object, ByVal e As System.EventArgs) Handles HideButton.Click
+    Private Sub FadeOut(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         Dim i As Integer = 0
         Do
             Me.Opacity = i / 25
@@ -31,7 +31,7 @@ Partial Public Class VirtualKeyboard
             Dim cp As CreateParams = MyBase.CreateParams
             ' 0x200 is the Win32 CS_NOCLOSE class style. It removes Close from the window menu and
             ' disables the title-bar close box, so the window is meant to be closed with
-            ' HideButton.
+            ' CloseButton.
             cp.ClassStyle = cp.ClassStyle Or &H200
             Return cp
         End Get
@@ -61,10 +61,10 @@ Partial Public Class VirtualKeyboard
 
         InputBox.Focus()
         ' This assignment raises TextChanged, so SyncTextToConverted runs here first. It sets a
-        ' preview and writes the same text back to Pencil.InputTextBox.
-        InputBox.Text = Pencil.InputTextBox.Text
-        ' Runs after that TextChanged pass. It sets the preview font, and the preview text it sets
-        ' replaces whatever the handler wrote.
+        ' preview and writes the same text back to Pencil.displaySecondary.
+        InputBox.Text = Pencil.displaySecondary.Text
+        ' Runs after that TextChanged pass. It sets the preview font; the preview text it sets is
+        ' the same the handler wrote, as both pick the converter by Pencil.check alike.
         If Pencil.check = 0 Then
             PreviewLabel.Font = officeFont
             PreviewLabel.Text = _officeAutomation.sinhala(InputBox.Text)
@@ -141,12 +141,12 @@ Partial Public Class VirtualKeyboard
     ''' </summary>
     Private Sub SyncTextToConverted(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputBox.TextChanged
         If Pencil.check = 0 Then
-            PreviewLabel.Text = _singlishConverter.unicode(InputBox.Text)
-        Else
             PreviewLabel.Text = _officeAutomation.sinhala(InputBox.Text)
+        Else
+            PreviewLabel.Text = _singlishConverter.unicode(InputBox.Text)
         End If
         ' Keeps the main window's input box in step with every change made here.
-        Pencil.InputTextBox.Text = InputBox.Text
+        Pencil.displaySecondary.Text = InputBox.Text
 
     End Sub
 
@@ -247,151 +247,151 @@ Partial Public Class VirtualKeyboard
         InputBox.AppendText(App.StringTable.ReadString(30608))
     End Sub
 
-    Private Sub AppendKey24(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton24.Click
+    Private Sub AppendKey24(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton012.Click
         InputBox.AppendText(App.StringTable.ReadString(40741))
     End Sub
 
-    Private Sub AppendKey25(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton25.Click
+    Private Sub AppendKey25(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton013.Click
         InputBox.AppendText(App.StringTable.ReadString(40748))
     End Sub
 
-    Private Sub AppendKey26(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton26.Click
+    Private Sub AppendKey26(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton014.Click
         InputBox.AppendText(App.StringTable.ReadString(27216))
     End Sub
 
-    Private Sub AppendKey27(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton27.Click
+    Private Sub AppendKey27(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton022.Click
         InputBox.AppendText(App.StringTable.ReadString(40753))
     End Sub
 
-    Private Sub AppendKey28(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton28.Click
+    Private Sub AppendKey28(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton023.Click
         InputBox.AppendText(App.StringTable.ReadString(40760))
     End Sub
 
-    Private Sub AppendKey29(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton29.Click
+    Private Sub AppendKey29(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton024.Click
         InputBox.AppendText(App.StringTable.ReadString(40765))
     End Sub
 
-    Private Sub AppendKey30(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton30.Click
+    Private Sub AppendKey30(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton032.Click
         InputBox.AppendText(App.StringTable.ReadString(40772))
     End Sub
 
-    Private Sub AppendKey31(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton31.Click
+    Private Sub AppendKey31(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton033.Click
         InputBox.AppendText(App.StringTable.ReadString(40777))
     End Sub
 
-    Private Sub AppendKey32(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton32.Click
+    Private Sub AppendKey32(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton034.Click
         InputBox.AppendText(App.StringTable.ReadString(40782))
     End Sub
 
-    Private Sub AppendKey33(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton33.Click
+    Private Sub AppendKey33(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton042.Click
         InputBox.AppendText(App.StringTable.ReadString(40787))
     End Sub
 
-    Private Sub AppendKey34(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton34.Click
+    Private Sub AppendKey34(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton043.Click
         InputBox.AppendText(App.StringTable.ReadString(40792))
     End Sub
 
-    Private Sub AppendKey35(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton35.Click
+    Private Sub AppendKey35(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton044.Click
         InputBox.AppendText(App.StringTable.ReadString(40799))
     End Sub
 
-    Private Sub AppendKey36(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton36.Click
+    Private Sub AppendKey36(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton052.Click
         InputBox.AppendText(App.StringTable.ReadString(22560))
     End Sub
 
-    Private Sub AppendKey37(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton37.Click
+    Private Sub AppendKey37(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton053.Click
         InputBox.AppendText(App.StringTable.ReadString(40804))
     End Sub
 
-    Private Sub AppendKey38(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton38.Click
+    Private Sub AppendKey38(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton054.Click
         InputBox.AppendText(App.StringTable.ReadString(40815))
     End Sub
 
-    Private Sub AppendKey39(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton39.Click
+    Private Sub AppendKey39(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton062.Click
         InputBox.AppendText(App.StringTable.ReadString(40820))
     End Sub
 
-    Private Sub AppendKey40(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton40.Click
+    Private Sub AppendKey40(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton063.Click
         InputBox.AppendText(App.StringTable.ReadString(40827))
     End Sub
 
-    Private Sub AppendKey41(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton41.Click
+    Private Sub AppendKey41(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton064.Click
         InputBox.AppendText(App.StringTable.ReadString(17948))
     End Sub
 
-    Private Sub AppendKey42(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton42.Click
+    Private Sub AppendKey42(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton072.Click
         InputBox.AppendText(App.StringTable.ReadString(40832))
     End Sub
 
-    Private Sub AppendKey43(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton43.Click
+    Private Sub AppendKey43(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton073.Click
         InputBox.AppendText(App.StringTable.ReadString(25273))
     End Sub
 
-    Private Sub AppendKey44(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton44.Click
+    Private Sub AppendKey44(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton074.Click
         InputBox.AppendText(App.StringTable.ReadString(40841))
     End Sub
 
-    Private Sub AppendKey45(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton45.Click
+    Private Sub AppendKey45(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton082.Click
         InputBox.AppendText(App.StringTable.ReadString(24439))
     End Sub
 
-    Private Sub AppendKey46(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton46.Click
+    Private Sub AppendKey46(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton083.Click
         InputBox.AppendText(App.StringTable.ReadString(40846))
     End Sub
 
-    Private Sub AppendKey47(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton47.Click
+    Private Sub AppendKey47(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton084.Click
         InputBox.AppendText(App.StringTable.ReadString(40853))
     End Sub
 
-    Private Sub AppendKey48(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton48.Click
+    Private Sub AppendKey48(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton092.Click
         InputBox.AppendText(App.StringTable.ReadString(40860))
     End Sub
 
-    Private Sub AppendKey49(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton49.Click
+    Private Sub AppendKey49(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton093.Click
         InputBox.AppendText(App.StringTable.ReadString(40867))
     End Sub
 
-    Private Sub AppendKey50(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton50.Click
+    Private Sub AppendKey50(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton094.Click
         InputBox.AppendText(App.StringTable.ReadString(40876))
     End Sub
 
-    Private Sub AppendKey51(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton51.Click
+    Private Sub AppendKey51(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton102.Click
         InputBox.AppendText(App.StringTable.ReadString(26661))
     End Sub
 
-    Private Sub AppendKey52(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton52.Click
+    Private Sub AppendKey52(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton103.Click
         InputBox.AppendText(App.StringTable.ReadString(40883))
     End Sub
 
-    Private Sub AppendKey53(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton53.Click
+    Private Sub AppendKey53(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton104.Click
         InputBox.AppendText(App.StringTable.ReadString(27046))
     End Sub
 
-    Private Sub AppendKey54(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton54.Click
+    Private Sub AppendKey54(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton112.Click
         InputBox.AppendText(App.StringTable.ReadString(40888))
     End Sub
 
-    Private Sub AppendKey55(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton55.Click
+    Private Sub AppendKey55(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton113.Click
         InputBox.AppendText(App.StringTable.ReadString(40893))
     End Sub
 
-    Private Sub AppendKey56(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton56.Click
+    Private Sub AppendKey56(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton114.Click
         InputBox.AppendText(App.StringTable.ReadString(40900))
     End Sub
 
-    Private Sub AppendKey57(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton57.Click
+    Private Sub AppendKey57(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton122.Click
         InputBox.AppendText(App.StringTable.ReadString(40907))
     End Sub
 
-    Private Sub AppendKey58(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton58.Click
+    Private Sub AppendKey58(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton123.Click
         InputBox.AppendText(App.StringTable.ReadString(40912))
     End Sub
 
-    Private Sub AppendKey59(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton59.Click
+    Private Sub AppendKey59(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton124.Click
         InputBox.AppendText(App.StringTable.ReadString(40917))
     End Sub
 
-    Private Sub AppendKey60(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton60.Click
+    Private Sub AppendKey60(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyButton132.Click
         InputBox.AppendText(App.StringTable.ReadString(40922))
     End Sub
 End Class

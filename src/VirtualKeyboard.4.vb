@@ -49,22 +49,29 @@ Partial Public Class VirtualKeyboard
         checkKeyPress(VirtualKey11, App.StringTable.ReadString(41522))
     End Sub
 
+    ''' <summary>
+    ''' Shows the key's caption and its help text, as ShowHelp does for the symbol keys.
+    ''' </summary>
+    Private Sub checkKeyPress(ByVal key As Button, ByVal text As String)
+        ShowHelp(key, text)
+    End Sub
+
     Private Sub OnBackspaceClick(ByVal sender As Object, ByVal e As EventArgs) Handles BackspaceButton.Click
         ' The non-empty test is turned into 1 or 0 and compared with stored values, so whether the
         ' deletion runs depends on that stored data.
-        If If(If(tbSearch.Text <> "", 1, 0) = App.EmbeddedData.ReadInt32(16884), 1, 0) = App.EmbeddedData.ReadInt32(16888) Then
+        If If(If(InputBox.Text <> "", 1, 0) = App.EmbeddedData.ReadInt32(16884), 1, 0) = App.EmbeddedData.ReadInt32(16888) Then
             ' The start index is Length minus a stored count. String.Remove throws
             ' ArgumentOutOfRangeException if that index or the length goes past the text.
-            tbSearch.Text = tbSearch.Text.Remove(tbSearch.Text.Length - App.EmbeddedData.ReadInt32(16892), App.EmbeddedData.ReadInt32(16896))
+            InputBox.Text = InputBox.Text.Remove(InputBox.Text.Length - App.EmbeddedData.ReadInt32(16892), App.EmbeddedData.ReadInt32(16896))
         End If
     End Sub
 
     Private Sub OnClearClick(ByVal sender As Object, ByVal e As EventArgs) Handles ClearButton.Click
-        ' This box and the search screen's search, category and name fields are all emptied.
-        tbSearch.Text = ""
-        App.HostModule.Forms.SearchForm.tbSearch.Text = ""
-        App.HostModule.Forms.SearchForm.tKategorie.Text = ""
-        App.HostModule.Forms.SearchForm.tName.Text = ""
+        ' This box and the bar's typed buffer, mode label and input box are all emptied.
+        InputBox.Text = ""
+        Pencil.displaySecondary.Text = ""
+        Pencil.modeIndicator.Text = ""
+        Pencil.txtMain.Text = ""
     End Sub
 
 End Class

@@ -32,23 +32,11 @@ Partial Public Class VirtualKeyboard
     Friend WithEvents _flowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents _panel1 As System.Windows.Forms.Panel
     Friend WithEvents _flowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents _button1 As System.Windows.Forms.Button
-    Friend WithEvents _button2 As System.Windows.Forms.Button
     Friend WithEvents _button3 As System.Windows.Forms.Button
-    Friend WithEvents _button4 As System.Windows.Forms.Button
-    Friend WithEvents _button5 As System.Windows.Forms.Button
-    Friend WithEvents _button6 As System.Windows.Forms.Button
-    Friend WithEvents _button7 As System.Windows.Forms.Button
-    Friend WithEvents _button8 As System.Windows.Forms.Button
-    Friend WithEvents _button9 As System.Windows.Forms.Button
     Friend WithEvents _button10 As System.Windows.Forms.Button
-    Friend WithEvents _button11 As System.Windows.Forms.Button
     Friend WithEvents _button12 As System.Windows.Forms.Button
-    Friend WithEvents _button13 As System.Windows.Forms.Button
     Friend WithEvents _button14 As System.Windows.Forms.Button
     Friend WithEvents _button15 As System.Windows.Forms.Button
-    Friend WithEvents _button16 As System.Windows.Forms.Button
-    Friend WithEvents _button17 As System.Windows.Forms.Button
     Friend WithEvents _button18 As System.Windows.Forms.Button
     Friend WithEvents _flowLayoutPanel4 As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents _button21 As System.Windows.Forms.Button
@@ -75,15 +63,11 @@ Partial Public Class VirtualKeyboard
     Friend WithEvents _button42 As System.Windows.Forms.Button
     Friend WithEvents _button43 As System.Windows.Forms.Button
     Friend WithEvents _button44 As System.Windows.Forms.Button
-    Friend WithEvents _button45 As System.Windows.Forms.Button
     Friend WithEvents _button46 As System.Windows.Forms.Button
     Friend WithEvents _button47 As System.Windows.Forms.Button
-    Friend WithEvents _button48 As System.Windows.Forms.Button
     Friend WithEvents _button49 As System.Windows.Forms.Button
     Friend WithEvents _button50 As System.Windows.Forms.Button
     Friend WithEvents _flowLayoutPanel3 As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents _button19 As System.Windows.Forms.Button
-    Friend WithEvents _button20 As System.Windows.Forms.Button
     Friend WithEvents _label2 As System.Windows.Forms.Label
     Friend WithEvents _button51 As System.Windows.Forms.Button
     Friend WithEvents _button52 As System.Windows.Forms.Button
@@ -100,16 +84,9 @@ Partial Public Class VirtualKeyboard
     Friend WithEvents _panel3 As System.Windows.Forms.Panel
     Friend WithEvents _button82 As System.Windows.Forms.Button
     Friend WithEvents _button81 As System.Windows.Forms.Button
-    Friend WithEvents _button79 As System.Windows.Forms.Button
     Friend WithEvents _button77 As System.Windows.Forms.Button
     Friend WithEvents _button76 As System.Windows.Forms.Button
     Friend WithEvents _button75 As System.Windows.Forms.Button
-    Friend WithEvents _button74 As System.Windows.Forms.Button
-    Friend WithEvents _button73 As System.Windows.Forms.Button
-    Friend WithEvents _button72 As System.Windows.Forms.Button
-    Friend WithEvents _button70 As System.Windows.Forms.Button
-    Friend WithEvents _button69 As System.Windows.Forms.Button
-    Friend WithEvents _button68 As System.Windows.Forms.Button
     Friend WithEvents _button67 As System.Windows.Forms.Button
     Friend WithEvents _button66 As System.Windows.Forms.Button
     Friend WithEvents _button65 As System.Windows.Forms.Button
@@ -120,11 +97,7 @@ Partial Public Class VirtualKeyboard
     Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _sinhalaLabel As System.Windows.Forms.Label
-    Friend WithEvents _inputBox As System.Windows.Forms.TextBox
-    Friend WithEvents _firstLabel As System.Windows.Forms.Label
     Friend WithEvents _labelL2 As System.Windows.Forms.Label
-    Friend WithEvents _button71 As System.Windows.Forms.Button
-    Friend WithEvents _hintLabel As System.Windows.Forms.Label
     Friend WithEvents _button78 As System.Windows.Forms.Button
 #End Region
     ''' <summary>
