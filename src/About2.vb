@@ -38,12 +38,12 @@ Public Class About2
         Dim targetYPosition As Integer
 
 
-        ' Top-align with bradarix_desktop when the primary screen has room below it; otherwise
+        ' Top-align with Pencil when the primary screen has room below it; otherwise
         ' align the bottoms. Example: height 1080, Y 900 leaves 180 < 316, so the bottoms line up.
-        If Screen.PrimaryScreen.Bounds.Height - bradarix_desktop.Location.Y > Me.Height Then
-            targetYPosition = bradarix_desktop.Location.Y
+        If Screen.PrimaryScreen.Bounds.Height - Pencil.Location.Y > Me.Height Then
+            targetYPosition = Pencil.Location.Y
         Else
-            targetYPosition = bradarix_desktop.Location.Y + bradarix_desktop.Height - Me.Height
+            targetYPosition = Pencil.Location.Y + Pencil.Height - Me.Height
 
         End If
 
@@ -54,13 +54,13 @@ Public Class About2
     Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'get "secondary" screen to screen available
         Dim targetXPosition As Integer
-        ' Not enough room right of bradarix_desktop, so sit 5 px to its left. Example: width 1920,
+        ' Not enough room right of Pencil, so sit 5 px to its left. Example: width 1920,
         ' X 1500, width 300 leaves 120 < 512, so X = 1500 - 517 = 983.
-        If (Screen.PrimaryScreen.Bounds.Width - (bradarix_desktop.Location.X + bradarix_desktop.Width) < Width) Then
-            targetXPosition = bradarix_desktop.Location.X - (Width + 5)
+        If (Screen.PrimaryScreen.Bounds.Width - (Pencil.Location.X + Pencil.Width) < Width) Then
+            targetXPosition = Pencil.Location.X - (Width + 5)
             Me.Location = New Point(targetXPosition, ApplicationGetLocation())
         Else
-            targetXPosition = bradarix_desktop.Location.X + bradarix_desktop.Width + 5
+            targetXPosition = Pencil.Location.X + Pencil.Width + 5
             Me.Location = New Point(targetXPosition, ApplicationGetLocation())
         End If
 

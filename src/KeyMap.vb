@@ -41,12 +41,12 @@ Public Class KeyMap
 
     Public Sub startPos()
 
-        If getChild.Location.Y > Me.Width Then
+        If Pencil.Location.Y > Me.Width Then
             ' Sits 10 pixels above the host's top edge.
-            Me.Location = New Point(getChild.Location.X, getChild.Location.Y - (Me.Height + 10))
+            Me.Location = New Point(Pencil.Location.X, Pencil.Location.Y - (Me.Height + 10))
         Else
             ' Sits 10 pixels below the host's bottom edge.
-            Me.Location = New Point(getChild.Location.X, getChild.Location.Y + getChild.Height + 10)
+            Me.Location = New Point(Pencil.Location.X, Pencil.Location.Y + Pencil.Height + 10)
         End If
     End Sub
 
@@ -64,7 +64,7 @@ Public Class KeyMap
 
 
         ' Matches the host's TopMost setting.
-        If getChild.TopMost Then
+        If Pencil.TopMost Then
             Me.TopMost = True
         Else
             Me.TopMost = False
@@ -97,11 +97,11 @@ Public Class KeyMap
     End Sub
 
     Private Sub showKeyMaps(sender As System.Object, e As System.EventArgs) Handles SettingsButton.Click
-        Pencil.KeyMapPanel.Visible = True
-        Pencil.FirstButton.Text = "Define Keymap"
+        Settings.KeyMapPanel.Visible = True
+        Settings.FirstButton.Text = "Define Keymap"
         Dim selectionDialog As DialogResult
 
-        selectionDialog = Pencil.ShowDialog()
+        selectionDialog = Settings.ShowDialog()
 
 
     End Sub

@@ -82,7 +82,7 @@ Public Class KeymapTips
     Next
     HintTextBox.Visible = True
 
-    If mp.TopMost = True Then
+    If Pencil.TopMost = True Then
       Me.TopMost = True
     Else
       Me.TopMost = False

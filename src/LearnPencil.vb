@@ -73,10 +73,10 @@ Public Class LearnPencil
             Next
             Me.Close()
             Me.Visible = 0
-            Settings_Dialog.ShowDialog()
+            Settings.ShowDialog()
 
         End If
-        If imageindex = 7 Then Button1.Text = "Finish"
+        If imageindex = 5 Then Button1.Text = "Finish"
     End Sub
 
     ''' <summary>
