@@ -24,7 +24,7 @@ Partial Public Class Pencil
         Me.shareMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.showCorrectItem = New System.Windows.Forms.ToolStripMenuItem
         Me.extraMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.onTop = New System.Windows.Forms.ToolStripMenuItem
+        Me.AlwaysOnTopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.autoStrt = New System.Windows.Forms.ToolStripMenuItem
         Me.optionsMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator
@@ -68,11 +68,42 @@ Partial Public Class Pencil
         Me.trayTimer = New System.Windows.Forms.Timer(Me._components)
         Me.miniTimer = New System.Windows.Forms.Timer(Me._components)
         Me.faultsTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.txtMain = New System.Windows.Forms.TextBox
+        Me.modeIndicator = New System.Windows.Forms.Label
+        Me.displaySecondary = New System.Windows.Forms.TextBox
+        Me.displaySuggest = New System.Windows.Forms.Label
+        Me.displayMain = New System.Windows.Forms.Label
+        Me.hides = New System.Windows.Forms.Button
+        Me.btnKeyboard = New System.Windows.Forms.Button
+        Me.btnSettings = New System.Windows.Forms.Button
+        Me.shc = New System.Windows.Forms.Panel
+        Me.labelPanel = New System.Windows.Forms.FlowLayoutPanel
+        Me.labelQWERTY2 = New System.Windows.Forms.Label
+        Me.labelPTK2 = New System.Windows.Forms.Label
+        Me.labelADDHCHEH2 = New System.Windows.Forms.Label
+        Me.labelQWERTY3 = New System.Windows.Forms.Label
+        Me.labelKBDD2 = New System.Windows.Forms.Label
+        Me.labelquestion2 = New System.Windows.Forms.Label
+        Me.textView = New System.Windows.Forms.TextBox
+        Me.translate_Text = New System.Windows.Forms.Label
+        Me.language_Detected = New System.Windows.Forms.Label
+        Me.language_DetectedByTranslate = New System.Windows.Forms.Label
+        Me.turnOnOffIndicator = New System.Windows.Forms.Label
+        Me.miniviewAutoSuggestButton = New System.Windows.Forms.Button
+        Me.miniviewHistoryTimer = New System.Windows.Forms.Timer(Me._components)
+        Me._10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me._30ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me._50ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me._70ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me._90ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.lockPositionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.pencilContext.SuspendLayout()
         Me.notifyMenu.SuspendLayout()
         Me.wordPanel.SuspendLayout()
         Me.mini.SuspendLayout()
         Me.secondPanel.SuspendLayout()
+        Me.shc.SuspendLayout()
+        Me.labelPanel.SuspendLayout()
         Me.flowLayoutPanel3.SuspendLayout()
         Me.tray.SuspendLayout()
         Me.mainPanel.SuspendLayout()
@@ -188,7 +219,7 @@ Partial Public Class Pencil
         '
         'reportMenu
         '
-        Me.reportMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.aboutMenu, Me.onTop, Me.autoStrt})
+        Me.reportMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.aboutMenu, Me.AlwaysOnTopToolStripMenuItem, Me.autoStrt})
         Me.reportMenu.ForeColor = System.Drawing.Color.LightGray
         Me.reportMenu.Image = Global.App.Resources2.screen
         Me.reportMenu.ImageTransparentColor = System.Drawing.Color.White
@@ -253,15 +284,15 @@ Partial Public Class Pencil
         '
         'onTop
         '
-        Me.onTop.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
-        Me.onTop.BackgroundImage = Global.App.Resources2.menu_backbground
-        Me.onTop.Checked = True
-        Me.onTop.CheckOnClick = True
-        Me.onTop.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.onTop.ForeColor = System.Drawing.Color.LightGray
-        Me.onTop.Name = "onTop"
-        Me.onTop.Size = New System.Drawing.Size(171, 22)
-        Me.onTop.Text = "Always on Top"
+        Me.AlwaysOnTopToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
+        Me.AlwaysOnTopToolStripMenuItem.BackgroundImage = Global.App.Resources2.menu_backbground
+        Me.AlwaysOnTopToolStripMenuItem.Checked = True
+        Me.AlwaysOnTopToolStripMenuItem.CheckOnClick = True
+        Me.AlwaysOnTopToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.AlwaysOnTopToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
+        Me.AlwaysOnTopToolStripMenuItem.Name = "onTop"
+        Me.AlwaysOnTopToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me.AlwaysOnTopToolStripMenuItem.Text = "Always on Top"
         '
         'autoStrt
         '
@@ -277,6 +308,7 @@ Partial Public Class Pencil
         '
         Me.optionsMenu.BackColor = System.Drawing.Color.Transparent
         Me.optionsMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.optionsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me._10ToolStripMenuItem, Me._30ToolStripMenuItem, Me._50ToolStripMenuItem, Me._70ToolStripMenuItem, Me._90ToolStripMenuItem, Me.lockPositionToolStripMenuItem})
         Me.optionsMenu.ForeColor = System.Drawing.Color.LightGray
         Me.optionsMenu.Image = Global.App.Resources2.settings
         Me.optionsMenu.Name = "optionsMenu"
@@ -639,9 +671,18 @@ Partial Public Class Pencil
         Me.secondPanel.Controls.Add(Me.Label2)
         Me.secondPanel.Controls.Add(Me.keylogger)
         Me.secondPanel.Controls.Add(Me.letterText)
+        Me.secondPanel.Controls.Add(Me.txtMain)
+        Me.secondPanel.Controls.Add(Me.modeIndicator)
+        Me.secondPanel.Controls.Add(Me.displaySecondary)
+        Me.secondPanel.Controls.Add(Me.displaySuggest)
+        Me.secondPanel.Controls.Add(Me.displayMain)
+        Me.secondPanel.Controls.Add(Me.hides)
+        Me.secondPanel.Controls.Add(Me.btnKeyboard)
+        Me.secondPanel.Controls.Add(Me.btnSettings)
+        Me.secondPanel.Controls.Add(Me.shc)
         Me.secondPanel.Dock = System.Windows.Forms.DockStyle.Right
         Me.secondPanel.Location = New System.Drawing.Point(399, 0)
-        Me.secondPanel.Margin = New System.Windows.Forms.Padding(390, 380, 390, 380)
+        Me.secondPanel.Margin = New System.Windows.Forms.Padding(0)
         Me.secondPanel.Name = "secondPanel"
         Me.secondPanel.Size = New System.Drawing.Size(50, 35)
         Me.secondPanel.TabIndex = 15
@@ -668,7 +709,7 @@ Partial Public Class Pencil
         Me.flowLayoutPanel3.Controls.Add(Me.wordPanel)
         Me.flowLayoutPanel3.Controls.Add(Me.mini)
         Me.flowLayoutPanel3.Controls.Add(Me.tray)
-        Me.flowLayoutPanel3.Dock = System.Windows.Forms.DockStyle.Right
+        Me.flowLayoutPanel3.Dock = System.Windows.Forms.DockStyle.None
         Me.flowLayoutPanel3.FlowDirection = System.Windows.Forms.FlowDirection.RightToLeft
         Me.flowLayoutPanel3.Location = New System.Drawing.Point(0, 0)
         Me.flowLayoutPanel3.Margin = New System.Windows.Forms.Padding(0)
@@ -767,6 +808,240 @@ Partial Public Class Pencil
         Me.trayClose.Text = App.StringTable.ReadString(33242)
         Me.trayClose.UseVisualStyleBackColor = App.EmbeddedData.ReadInt32(5252) <> 0
         '
+        'txtMain
+        '
+        Me.txtMain.Font = New System.Drawing.Font("Segoe UI", 12.0!)
+        Me.txtMain.Location = New System.Drawing.Point(3, 3)
+        Me.txtMain.Multiline = True
+        Me.txtMain.Name = "txtMain"
+        Me.txtMain.Size = New System.Drawing.Size(150, 29)
+        Me.txtMain.TabIndex = 0
+        '
+        'modeIndicator
+        '
+        Me.modeIndicator.ForeColor = System.Drawing.Color.White
+        Me.modeIndicator.Location = New System.Drawing.Point(156, 3)
+        Me.modeIndicator.Name = "modeIndicator"
+        Me.modeIndicator.Size = New System.Drawing.Size(30, 29)
+        Me.modeIndicator.Font = New System.Drawing.Font("Segoe UI", 12.0!)
+        Me.modeIndicator.Text = "අ"
+        Me.modeIndicator.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'displaySecondary
+        '
+        Me.displaySecondary.Font = New System.Drawing.Font("Segoe UI", 12.0!)
+        Me.displaySecondary.Location = New System.Drawing.Point(189, 3)
+        Me.displaySecondary.Name = "displaySecondary"
+        Me.displaySecondary.ReadOnly = True
+        Me.displaySecondary.Size = New System.Drawing.Size(110, 29)
+        Me.displaySecondary.TabStop = False
+        '
+        'displaySuggest
+        '
+        Me.displaySuggest.ForeColor = System.Drawing.Color.White
+        Me.displaySuggest.Location = New System.Drawing.Point(302, 3)
+        Me.displaySuggest.Name = "displaySuggest"
+        Me.displaySuggest.Size = New System.Drawing.Size(200, 29)
+        Me.displaySuggest.Font = New System.Drawing.Font("Segoe UI", 14.25!)
+        Me.displaySuggest.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'displayMain
+        '
+        Me.displayMain.ForeColor = System.Drawing.Color.White
+        Me.displayMain.Location = New System.Drawing.Point(302, 3)
+        Me.displayMain.Name = "displayMain"
+        Me.displayMain.Size = New System.Drawing.Size(200, 29)
+        Me.displayMain.Visible = False
+        '
+        'hides
+        '
+        Me.hides.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.hides.ForeColor = System.Drawing.Color.White
+        Me.hides.Image = Global.App.Resources2.downArrow
+        Me.hides.Location = New System.Drawing.Point(505, 3)
+        Me.hides.Name = "hides"
+        Me.hides.Size = New System.Drawing.Size(29, 29)
+        Me.hides.TabStop = False
+        Me.hides.Text = "v"
+        '
+        'btnKeyboard
+        '
+        Me.btnKeyboard.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnKeyboard.ForeColor = System.Drawing.Color.White
+        Me.btnKeyboard.Location = New System.Drawing.Point(537, 3)
+        Me.btnKeyboard.Name = "btnKeyboard"
+        Me.btnKeyboard.Size = New System.Drawing.Size(80, 29)
+        Me.btnKeyboard.TabStop = False
+        Me.btnKeyboard.Text = "Keyboard"
+        '
+        'btnSettings
+        '
+        Me.btnSettings.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnSettings.ForeColor = System.Drawing.Color.White
+        Me.btnSettings.Location = New System.Drawing.Point(620, 3)
+        Me.btnSettings.Name = "btnSettings"
+        Me.btnSettings.Size = New System.Drawing.Size(80, 29)
+        Me.btnSettings.TabStop = False
+        Me.btnSettings.Text = "Settings"
+        '
+        'shc
+        '
+        Me.shc.AutoSize = True
+        Me.shc.Controls.Add(Me.labelPanel)
+        Me.shc.Controls.Add(Me.textView)
+        Me.shc.Controls.Add(Me.translate_Text)
+        Me.shc.Controls.Add(Me.language_Detected)
+        Me.shc.Controls.Add(Me.language_DetectedByTranslate)
+        Me.shc.Controls.Add(Me.turnOnOffIndicator)
+        Me.shc.Controls.Add(Me.miniviewAutoSuggestButton)
+        Me.shc.Location = New System.Drawing.Point(3, 38)
+        Me.shc.Name = "shc"
+        Me.shc.Size = New System.Drawing.Size(697, 60)
+        Me.shc.Visible = False
+        '
+        'labelPanel
+        '
+        Me.labelPanel.AutoSize = True
+        Me.labelPanel.Controls.Add(Me.labelQWERTY2)
+        Me.labelPanel.Controls.Add(Me.labelPTK2)
+        Me.labelPanel.Controls.Add(Me.labelADDHCHEH2)
+        Me.labelPanel.Controls.Add(Me.labelQWERTY3)
+        Me.labelPanel.Controls.Add(Me.labelKBDD2)
+        Me.labelPanel.Controls.Add(Me.labelquestion2)
+        Me.labelPanel.Location = New System.Drawing.Point(0, 0)
+        Me.labelPanel.Name = "labelPanel"
+        Me.labelPanel.Size = New System.Drawing.Size(697, 25)
+        '
+        'labelQWERTY2
+        '
+        Me.labelQWERTY2.ForeColor = System.Drawing.Color.White
+        Me.labelQWERTY2.Location = New System.Drawing.Point(0, 0)
+        Me.labelQWERTY2.Name = "labelQWERTY2"
+        Me.labelQWERTY2.Size = New System.Drawing.Size(110, 25)
+        '
+        'labelPTK2
+        '
+        Me.labelPTK2.ForeColor = System.Drawing.Color.White
+        Me.labelPTK2.Location = New System.Drawing.Point(0, 0)
+        Me.labelPTK2.Name = "labelPTK2"
+        Me.labelPTK2.Size = New System.Drawing.Size(110, 25)
+        '
+        'labelADDHCHEH2
+        '
+        Me.labelADDHCHEH2.ForeColor = System.Drawing.Color.White
+        Me.labelADDHCHEH2.Location = New System.Drawing.Point(0, 0)
+        Me.labelADDHCHEH2.Name = "labelADDHCHEH2"
+        Me.labelADDHCHEH2.Size = New System.Drawing.Size(110, 25)
+        '
+        'labelQWERTY3
+        '
+        Me.labelQWERTY3.ForeColor = System.Drawing.Color.White
+        Me.labelQWERTY3.Location = New System.Drawing.Point(0, 0)
+        Me.labelQWERTY3.Name = "labelQWERTY3"
+        Me.labelQWERTY3.Size = New System.Drawing.Size(110, 25)
+        '
+        'labelKBDD2
+        '
+        Me.labelKBDD2.ForeColor = System.Drawing.Color.White
+        Me.labelKBDD2.Location = New System.Drawing.Point(0, 0)
+        Me.labelKBDD2.Name = "labelKBDD2"
+        Me.labelKBDD2.Size = New System.Drawing.Size(110, 25)
+        '
+        'labelquestion2
+        '
+        Me.labelquestion2.ForeColor = System.Drawing.Color.White
+        Me.labelquestion2.Location = New System.Drawing.Point(0, 0)
+        Me.labelquestion2.Name = "labelquestion2"
+        Me.labelquestion2.Size = New System.Drawing.Size(110, 25)
+        '
+        'textView
+        '
+        Me.textView.Location = New System.Drawing.Point(0, 31)
+        Me.textView.Name = "textView"
+        Me.textView.Size = New System.Drawing.Size(200, 23)
+        Me.textView.TabStop = False
+        '
+        'translate_Text
+        '
+        Me.translate_Text.ForeColor = System.Drawing.Color.White
+        Me.translate_Text.Location = New System.Drawing.Point(203, 31)
+        Me.translate_Text.Name = "translate_Text"
+        Me.translate_Text.Size = New System.Drawing.Size(110, 23)
+        '
+        'language_Detected
+        '
+        Me.language_Detected.ForeColor = System.Drawing.Color.White
+        Me.language_Detected.Location = New System.Drawing.Point(316, 31)
+        Me.language_Detected.Name = "language_Detected"
+        Me.language_Detected.Size = New System.Drawing.Size(110, 23)
+        '
+        'language_DetectedByTranslate
+        '
+        Me.language_DetectedByTranslate.ForeColor = System.Drawing.Color.White
+        Me.language_DetectedByTranslate.Location = New System.Drawing.Point(429, 31)
+        Me.language_DetectedByTranslate.Name = "language_DetectedByTranslate"
+        Me.language_DetectedByTranslate.Size = New System.Drawing.Size(110, 23)
+        '
+        'turnOnOffIndicator
+        '
+        Me.turnOnOffIndicator.ForeColor = System.Drawing.Color.White
+        Me.turnOnOffIndicator.Location = New System.Drawing.Point(542, 31)
+        Me.turnOnOffIndicator.Name = "turnOnOffIndicator"
+        Me.turnOnOffIndicator.Size = New System.Drawing.Size(60, 23)
+        '
+        'miniviewAutoSuggestButton
+        '
+        Me.miniviewAutoSuggestButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.miniviewAutoSuggestButton.ForeColor = System.Drawing.Color.White
+        Me.miniviewAutoSuggestButton.Location = New System.Drawing.Point(605, 31)
+        Me.miniviewAutoSuggestButton.Name = "miniviewAutoSuggestButton"
+        Me.miniviewAutoSuggestButton.Size = New System.Drawing.Size(90, 23)
+        Me.miniviewAutoSuggestButton.TabStop = False
+        Me.miniviewAutoSuggestButton.Text = "Suggest"
+        '
+        '_10ToolStripMenuItem
+        '
+        Me._10ToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
+        Me._10ToolStripMenuItem.Name = "_10ToolStripMenuItem"
+        Me._10ToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me._10ToolStripMenuItem.Text = "10 %"
+        '
+        '_30ToolStripMenuItem
+        '
+        Me._30ToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
+        Me._30ToolStripMenuItem.Name = "_30ToolStripMenuItem"
+        Me._30ToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me._30ToolStripMenuItem.Text = "30 %"
+        '
+        '_50ToolStripMenuItem
+        '
+        Me._50ToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
+        Me._50ToolStripMenuItem.Name = "_50ToolStripMenuItem"
+        Me._50ToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me._50ToolStripMenuItem.Text = "50 %"
+        '
+        '_70ToolStripMenuItem
+        '
+        Me._70ToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
+        Me._70ToolStripMenuItem.Name = "_70ToolStripMenuItem"
+        Me._70ToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me._70ToolStripMenuItem.Text = "70 %"
+        '
+        '_90ToolStripMenuItem
+        '
+        Me._90ToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
+        Me._90ToolStripMenuItem.Name = "_90ToolStripMenuItem"
+        Me._90ToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me._90ToolStripMenuItem.Text = "90 %"
+        '
+        'lockPositionToolStripMenuItem
+        '
+        Me.lockPositionToolStripMenuItem.CheckOnClick = True
+        Me.lockPositionToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
+        Me.lockPositionToolStripMenuItem.Name = "lockPositionToolStripMenuItem"
+        Me.lockPositionToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me.lockPositionToolStripMenuItem.Text = "Lock Position"
+        '
         'trayTimer
         '
         Me.trayTimer.Enabled = True
@@ -802,6 +1077,9 @@ Partial Public Class Pencil
         Me.notifyMenu.ResumeLayout(False)
         Me.wordPanel.ResumeLayout(False)
         Me.mini.ResumeLayout(False)
+        Me.labelPanel.ResumeLayout(False)
+        Me.shc.ResumeLayout(False)
+        Me.shc.PerformLayout()
         Me.secondPanel.ResumeLayout(False)
         Me.secondPanel.PerformLayout()
         Me.flowLayoutPanel3.ResumeLayout(False)

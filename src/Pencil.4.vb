@@ -103,6 +103,16 @@ Partial Public Class Pencil
 
     End Function
 
+    ' The foreground window's title, or empty text where the system cannot say.
+    Private Function getForegroundWindowTitle() As String
+        Dim windowTitle As New StringBuilder(256)
+        Try
+            GetWindowText(CInt(GetForegroundWindow()), windowTitle, 256)
+        Catch ex As Exception
+        End Try
+        Return windowTitle.ToString()
+    End Function
+
     Public Sub autoAdjust()
         Dim pName As String
         ' Skip when the mini window itself has focus, so it never follows its own caret.
@@ -129,6 +139,29 @@ Partial Public Class Pencil
 #End Region
 
 #Region "Applying Form Settings at Startup"
+
+    Private Sub Pencil_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Line i of each word list is the same word.
+        engList = App.Resources2.EnglishWords.Split(ControlChars.Lf)
+        list = App.Resources2.WordList.Split(ControlChars.Lf)
+        officeWordList = App.Resources2.OfficeWordList.Split(ControlChars.Lf)
+        K.SetHook()
+        setProperties()
+    End Sub
+
+    Private Sub Pencil_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        My.Forms.OfficeWord.Show()
+    End Sub
+
+    ' TopMost follows the Always on Top item.
+    Public Sub onTop()
+        Me.TopMost = AlwaysOnTopToolStripMenuItem.Checked
+    End Sub
+
+    ' Dragging is allowed unless the position is locked.
+    Public Sub dragWindow()
+        _dragEnabled = Not lockPositionToolStripMenuItem.Checked
+    End Sub
 
     Public Sub setProperties()
         If My.Settings.madeSettings Then
@@ -250,9 +283,9 @@ Partial Public Class Pencil
         ' Only 1..1000 ms is accepted. Anything else, including 0, falls back to 450 ms, because a
         ' Windows Forms timer rejects intervals below 1.
         If My.Settings.speed > 0 And My.Settings.speed < 1001 Then
-            AutoCheckClipTimer.Interval = My.Settings.speed
+            faultsTimer.Interval = My.Settings.speed
         Else
-            AutoCheckClipTimer.Interval = 450
+            faultsTimer.Interval = 450
         End If
 
         If My.Settings.encodeInLetters = True Then
@@ -264,12 +297,70 @@ Partial Public Class Pencil
         numberOfWords = My.Settings.numberOfWords
 
 
-        _toolTip.SetToolTip(miniviewClose, "Minimize")
+        _toolTip.SetToolTip(miniClose, "Minimize")
 
     End Sub
 
 #End Region
 
+
+#Region "Window"
+    Private Sub StartDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
+        If _dragEnabled Then
+            _isDragging = True
+            _caretPosition = Cursor.Position.X - Me.Left
+            _dragOffsetY = Cursor.Position.Y - Me.Top
+        End If
+    End Sub
+
+    Private Sub DragBar(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
+        If _isDragging Then
+            Me.Top = Cursor.Position.Y - _dragOffsetY
+            Me.Left = Cursor.Position.X - _caretPosition
+        End If
+    End Sub
+
+    Private Sub EndDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp
+        _isDragging = False
+    End Sub
+
+    Private Sub OnAlwaysOnTopClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlwaysOnTopToolStripMenuItem.Click
+        onTop()
+    End Sub
+
+    Private Sub OnLockPositionClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lockPositionToolStripMenuItem.Click
+        dragWindow()
+    End Sub
+
+    Private Sub OnPowerClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles miniviewU.Click
+        translatorStatus()
+    End Sub
+
+    Private Sub OnOptionsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles optionsMenu.Click
+        ShowSettingsBeside()
+    End Sub
+
+    Private Sub OnAboutClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles aboutItem.Click, AboutToolStripMenuItem.Click
+        My.Forms.About2.Show()
+    End Sub
+
+    Private Sub OnHelpClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles helpItem.Click, helpMenuView.Click
+        My.Forms.LearnPencil.Show()
+    End Sub
+
+    Private Sub OnKeysSetupClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles keysSetupMenu.Click
+        My.Forms.KeyMap.Show()
+    End Sub
+
+    Private Sub OnReportHelpClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles helpMenu.Click
+        My.Forms.KeymapTips.Show()
+    End Sub
+
+    ' Close All ends the program through HandleFormClosing.
+    Private Sub OnCloseAllClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles closeOption.Click, closingText.Click
+        MyBase.Close()
+    End Sub
+#End Region
 
 #Region "Miniview ON/OFF"
     Public Sub translatorStatus( _
@@ -277,7 +368,7 @@ Partial Public Class Pencil
         textView.Text = ""
         language_Detected.Text = ""
         language_DetectedByTranslate.Text = ""
-        SMARTCompletionEngine.inputTextBox.Clear()
+        My.Forms.VirtualKeyboard.InputBox.Clear()
 
 
         turnOnOffIndicator.Visible = False
@@ -285,14 +376,14 @@ Partial Public Class Pencil
         ' turnonoff 1 means clipboard watching is running. Each call flips it.
         If turnonoff = 1 Then
             turnonoff = 0
-            miniviewPowerButton.Image = My.Resources.miniviewOn
-            _toolTip.SetToolTip(miniviewPowerButton, "On")
+            miniviewU.Image = App.Resources2.miniviewOn
+            _toolTip.SetToolTip(miniviewU, "On")
 
             Me.setDefaultLocation()
-            AutoCheckClipTimer.Stop()
+            faultsTimer.Stop()
 
-            If SMARTCompletionEngine.Visible Then _
-        SMARTCompletionEngine.Close()
+            If My.Forms.VirtualKeyboard.Visible Then _
+        My.Forms.VirtualKeyboard.Close()
 
             miniviewAutoSuggestButton.Enabled = True
 
@@ -311,10 +402,10 @@ Partial Public Class Pencil
             End If
         Else
             turnonoff = 1
-            miniviewPowerButton.Image = My.Resources.miniviewOff
-            _toolTip.SetToolTip(miniviewPowerButton, "Off")
+            miniviewU.Image = App.Resources2.miniviewOff
+            _toolTip.SetToolTip(miniviewU, "Off")
 
-            AutoCheckClipTimer.Start() 'Auto Checking Clip Timer checks the clipboard
+            faultsTimer.Start() 'Auto Checking Clip Timer checks the clipboard
             If translate_Text.Text = "Translating...." = True Then miniviewAutoSuggestButton.Enabled = True
 
             If My.Settings.autoPosition Then autoPosition = True
@@ -339,7 +430,7 @@ Partial Public Class Pencil
 
 
 
-    Private Sub HandleFormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub HandleFormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
 
             ' The saved clipboard is restored only if the clipboard still holds this form's
@@ -350,10 +441,10 @@ Partial Public Class Pencil
 
 
             ' Timers stop before the hook is disposed, so no tick runs against a released hook.
-            AutoCheckClipTimer.Stop()
+            faultsTimer.Stop()
             miniviewHistoryTimer.Stop()
 
-            globalHook.DiposeHook()
+            K.DiposeHook()
 
             ' The system cursor is reset to the .cur file whether or not watching was on.
             Dim path As String = Application.StartupPath & "\pencil.cur"

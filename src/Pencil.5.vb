@@ -7,6 +7,8 @@ Partial Public Class Pencil
         ' This runs only while send is set, and UpdateLabelVisibility clears send when there is no
         ' input.
         If send Then
+            ' The keys sent below come back through the hook; they are not read during this tick.
+            _isTyping = True
             t2State = My.Settings.t2State
             send = My.Settings.send
             hideLabels()
@@ -100,6 +102,7 @@ Partial Public Class Pencil
                 ' SendKeys reads +, ^, %, ~, braces and parentheses as key codes, not as literal
                 ' text.
                 SendKeys.Send(_composedText)
+                SendKeys.Flush()
                 t2State = My.Settings.t2State
             End If
 
@@ -116,8 +119,8 @@ Partial Public Class Pencil
             labelPanel.Visible = My.Settings.hideCI
             displaySuggest.Text = ""
 
-            pageA.Page0.displaySecondary.Clear()
-            pageA.Page0.displaySuggest.Text = ""
+            Me.displaySecondary.Clear()
+            Me.displaySuggest.Text = ""
             FlushMemory()
         End If
 
@@ -161,6 +164,36 @@ Partial Public Class Pencil
             End If
         End If
 
+    End Sub
+
+    'Keys typed in the bar's box
+    Private Sub OnKeyTyped(ByVal window As IntPtr, ByVal key As Char) Handles K.KeyTyped
+        If _isTyping Or window <> txtMain.Handle Then Exit Sub
+        If key = " "c Or key = ControlChars.Cr Then
+            ' Space or enter ends the word, and CommitSuggestion types it on the next tick.
+            If displaySecondary.Text <> "" Then
+                ApplyFontAndConvert()
+                enterKey = key = ControlChars.Cr
+                lastLetter = If(enterKey, "~", " ")
+                displayMain.Text &= key
+                send = True
+            End If
+        ElseIf key = ControlChars.Back Then
+            If displaySecondary.Text <> "" Then
+                displaySecondary.Text = displaySecondary.Text.Remove(displaySecondary.Text.Length - 1)
+                displayMain.Text = displayMain.Text.Remove(displayMain.Text.Length - 1)
+            End If
+        ElseIf Not Char.IsControl(key) Then
+            displaySecondary.Text &= key
+            displayMain.Text &= key
+        End If
+    End Sub
+
+    ' Hides the labels in labelPanel.
+    Private Sub hideLabels()
+        For Each label As Control In labelPanel.Controls
+            label.Visible = False
+        Next
     End Sub
 
     'After calculation

@@ -5,22 +5,21 @@ Partial Public Class Pencil
 
 
     Private Sub SuggestWords()
-        If tBody.Text <> "" And tMode.Text <> App.StringTable.ReadString(15640) Then
+        If displaySecondary.Text <> "" And modeIndicator.Text <> App.StringTable.ReadString(15640) Then
             ' officeWordList and list are read with the same index as engList, so all three arrays
             ' must line up entry for entry and be at least as long as engList.
             For i As Integer = 0 To engList.Length - 1
                 ' Newlines become spaces before every comparison, so a line break in the typed
                 ' text matches like a space.
-                tBody.Text = tBody.Text.Replace(vbLf, " ")
-                If engList(i).Contains(tBody.Text) Then
-                    If engList(i).Length >= tBody.Text.Length Then
+                displaySecondary.Text = displaySecondary.Text.Replace(vbLf, " ")
+                If engList(i).Contains(displaySecondary.Text) Then
+                    If engList(i).Length >= displaySecondary.Text.Length Then
 
-                        ' The match test is strict: the entry's first (typed length + 2)
-                        ' characters, once trimmed, must equal the typed text exactly, so Contains
-                        ' above is only a coarse filter.
-                        _lastWindowTitle = engList(i).Substring(0, tBody.Text.Length + 2)
+                        ' The match test is strict: the entry must begin with the typed text, so
+                        ' Contains above is only a coarse filter.
+                        _lastWindowTitle = engList(i).Substring(0, displaySecondary.Text.Length)
                         _lastWindowTitle = _lastWindowTitle.Trim
-                        If _lastWindowTitle.Equals(tBody.Text) Then
+                        If _lastWindowTitle.Equals(displaySecondary.Text) Then
                             ' check picks the source for the shown word: 0 reads officeWordList,
                             ' any other value reads list.
                             If check = 0 Then
@@ -29,82 +28,93 @@ Partial Public Class Pencil
                                 ' the scan early.
                                 Select Case _suggestionIndex
                                     Case 0
-                                        w1.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
-                                        w1.Visible = True
+                                        word11.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
+                                        word11.Visible = True
                                         Exit Select
                                     Case 1
-                                        w2.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
-                                        w2.Visible = True
+                                        word22.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
+                                        word22.Visible = True
                                         Exit Select
                                     Case 2
-                                        w3.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
-                                        w3.Visible = True
+                                        word33.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
+                                        word33.Visible = True
                                         Exit Select
                                     Case 3
-                                        w4.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
-                                        w4.Visible = True
+                                        word44.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
+                                        word44.Visible = True
                                         Exit Select
                                     Case 4
-                                        w5.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
-                                        w5.Visible = True
+                                        word55.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
+                                        word55.Visible = True
                                         Exit Select
                                     Case 5
-                                        w6.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
-                                        w6.Visible = True
+                                        word66.Text = App.StringTable.ReadString(35054) & stripInvisibleCharacters(officeWordList(i))
+                                        word66.Visible = True
                                         Exit Select
                                 End Select
                             Else
                                 Select Case _suggestionIndex
                                     Case 0
-                                        w1.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
-                                        w1.Visible = True
+                                        word11.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
+                                        word11.Visible = True
                                         Exit Select
                                     Case 1
-                                        w2.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
-                                        w2.Visible = True
+                                        word22.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
+                                        word22.Visible = True
                                         Exit Select
                                     Case 2
-                                        w3.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
-                                        w3.Visible = True
+                                        word33.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
+                                        word33.Visible = True
                                         Exit Select
                                     Case 3
-                                        w4.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
-                                        w4.Visible = True
+                                        word44.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
+                                        word44.Visible = True
                                         Exit Select
                                     Case 4
-                                        w5.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
-                                        w5.Visible = True
+                                        word55.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
+                                        word55.Visible = True
                                         Exit Select
                                     Case 5
-                                        w6.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
-                                        w6.Visible = True
+                                        word66.Text = App.StringTable.ReadString(35065) & stripInvisibleCharacters(list(i))
+                                        word66.Visible = True
                                         Exit Select
                                 End Select
                             End If
 
-                            ' Once numberOfWords matches are shown, the index goes back to 0 and
-                            ' the scan stops.
+                            ' Once numberOfWords matches are shown, the scan stops.
                             _suggestionIndex += 1
                             If _suggestionIndex = numberOfWords Then
-                                _suggestionIndex = 0
                                 Exit For
                             End If
                         End If
                     End If
                 End If
             Next
-            ' The argument is the number of slots filled, except after the early stop, where the
-            ' index was already reset and 0 is passed.
+            ' The argument is the number of slots filled.
             sortWord(_suggestionIndex)
             _suggestionIndex = 0
             _lastWindowTitle = ""
         End If
     End Sub
+    ' Slots past count are emptied and hidden, so no older word stays showing.
+    Private Sub sortWord(ByVal count As Integer)
+        Dim slots() As Label = {word11, word22, word33, word44, word55, word66}
+        For i As Integer = count To slots.Length - 1
+            slots(i).Text = ""
+            slots(i).Visible = False
+        Next
+    End Sub
+
+    ' Line ends and other control characters of the word lists come off.
+    Private Function stripInvisibleCharacters(ByVal text As String) As String
+        Return String.Concat(text.Where(Function(c) Not Char.IsControl(c)))
+    End Function
+
     ''' <summary>
     ''' Any exception in a step ends this tick with no message and skips the steps after it. The
     ''' next tick starts again from the first step.
     ''' </summary>
-    Private Sub OnUpdateTick(sender As Object, e As EventArgs) Handles predictTimer.Tick
+    Private Sub OnUpdateTick(sender As Object, e As EventArgs) Handles miniTimer.Tick
         Try
             UpdateLabelVisibility()
             CommitSuggestion()
@@ -113,10 +123,12 @@ Partial Public Class Pencil
             End If
             ApplyFontAndConvert()
         Catch ex As Exception
+        Finally
+            _isTyping = False
         End Try
     End Sub
 
-    Private Sub OnToggleChanged(sender As Object, e As EventArgs) Handles positionTimer.Tick
+    Private Sub OnToggleChanged(sender As Object, e As EventArgs) Handles trayTimer.Tick
 
         ' Automatic placement runs only when turnonoff is exactly 1. The menu flag is updated on
         ' every tick either way.
@@ -127,7 +139,7 @@ Partial Public Class Pencil
     End Sub
 
     Private Sub UpdateMenuCheck()
-        If getForegroundWindowTitle() = Me.Text Or getForegroundWindowTitle() = My.Forms.ShortcutKeys.Text Or getForegroundWindowTitle() = My.Forms.VirtualKeyboard.Text Or getForegroundWindowTitle() = My.Forms.KeyRecorder.Text Or getForegroundWindowTitle() = My.Forms.AppearanceSettings.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Or getForegroundWindowTitle() = My.Forms.KeyboardSettings.Text Then
+        If getForegroundWindowTitle() = Me.Text Or getForegroundWindowTitle() = My.Forms.KeyMap.Text Or getForegroundWindowTitle() = My.Forms.VirtualKeyboard.Text Or getForegroundWindowTitle() = My.Forms.KeymapTips.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Then
             If fsh.checkMenu Then
                 fsh.checkMenu = False
             End If
@@ -144,20 +156,20 @@ Partial Public Class Pencil
             ' With autoPosition and t2State both off, the form is never moved here.
             If t2State Then
                 ' The comparison is case-sensitive, so only "caps" and "Caps" count, not "CAPS".
-                If tBody.Text = "" Or tBody.Text = "caps" Or tBody.Text = "Caps" Then
+                If displaySecondary.Text = "" Or displaySecondary.Text = "caps" Or displaySecondary.Text = "Caps" Then
                     setDefaultLocation()
                 Else
                     UpdateCaretLocation()
                     ' A caret at (0,0) is treated as not found.
                     If _caretLocation.X > 0 Or _caretLocation.Y > 0 Then
-                        If getForegroundWindowTitle() = My.Forms.KeyboardSettings.Text Then
+                        If getForegroundWindowTitle() = My.Forms.Settings.Text Then
                             autoAdjust()
                         End If
                     Else
                         ' If one of this program's own windows has focus, the form goes back to
-                        ' its default place only when tBar is empty.
-                        If getForegroundWindowTitle() = Me.Text Or getForegroundWindowTitle() = My.Forms.ShortcutKeys.Text Or getForegroundWindowTitle() = My.Forms.VirtualKeyboard.Text Or getForegroundWindowTitle() = My.Forms.KeyRecorder.Text Or getForegroundWindowTitle() = My.Forms.AppearanceSettings.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Or getForegroundWindowTitle() = My.Forms.KeyboardSettings.Text Then
-                            If tBar.Text = "" Then
+                        ' its default place only when txtMain is empty.
+                        If getForegroundWindowTitle() = Me.Text Or getForegroundWindowTitle() = My.Forms.KeyMap.Text Or getForegroundWindowTitle() = My.Forms.VirtualKeyboard.Text Or getForegroundWindowTitle() = My.Forms.KeymapTips.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Then
+                            If txtMain.Text = "" Then
                                 setDefaultLocation()
                             End If
                         Else
@@ -225,7 +237,7 @@ Partial Public Class Pencil
         txtMain.Focus()
         ' This opens KeyboardSettings where it last was. Only ShowSettingsBeside moves the
         ' Settings form.
-        My.Forms.KeyboardSettings.Show()
+        My.Forms.Settings.Show()
     End Sub
 
     Private Sub ShowSettingsBeside()

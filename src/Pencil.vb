@@ -7,68 +7,97 @@ Partial Public Class Pencil
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents mainMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents KeyMapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents textLabel As System.Windows.Forms.Label
-    Friend WithEvents english As System.Windows.Forms.Label
-    Friend WithEvents PreferencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miniviewU As System.Windows.Forms.Button
+    Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents pencilContext As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents closeOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents intelView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents helpItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents label22 As System.Windows.Forms.Label
+    Friend WithEvents optionsMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents UpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LookForNewVersionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VisitMibelioWebsiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend Shadows WithEvents close As System.Windows.Forms.Button
+    Friend WithEvents wwwlink As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents aboutApp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents homeLink As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
-    Friend WithEvents sysTray As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ShowWindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents sms As System.Windows.Forms.TextBox
-    Friend WithEvents sinhala As System.Windows.Forms.Label
-    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents l1 As System.Windows.Forms.Label
-    Friend WithEvents l2 As System.Windows.Forms.Label
-    Friend WithEvents l3 As System.Windows.Forms.Label
-    Friend WithEvents l4 As System.Windows.Forms.Label
-    Friend WithEvents l5 As System.Windows.Forms.Label
-    Friend WithEvents l6 As System.Windows.Forms.Label
-    Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents t As System.Windows.Forms.Timer
-    Friend WithEvents t2 As System.Windows.Forms.Timer
-    Friend WithEvents Button7 As System.Windows.Forms.Button
-    Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button8 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents sms2 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyboardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ReportAProblemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WindowToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents notice As System.Windows.Forms.NotifyIcon
+    Friend WithEvents notifyMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents helpMenuView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents aboutItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents closingText As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents hideView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miniview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents keylogger As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents wordPanel As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents word11 As System.Windows.Forms.Label
+    Friend WithEvents word22 As System.Windows.Forms.Label
+    Friend WithEvents word33 As System.Windows.Forms.Label
+    Friend WithEvents word44 As System.Windows.Forms.Label
+    Friend WithEvents word55 As System.Windows.Forms.Label
+    Friend WithEvents word66 As System.Windows.Forms.Label
+    Friend WithEvents mini As System.Windows.Forms.Panel
+    Friend WithEvents secondPanel As System.Windows.Forms.Panel
+    Friend WithEvents flowLayoutPanel3 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents trayTimer As System.Windows.Forms.Timer
+    Friend WithEvents miniTimer As System.Windows.Forms.Timer
+    Friend WithEvents miniClose As System.Windows.Forms.Button
+    Friend WithEvents tray As System.Windows.Forms.Panel
+    Friend WithEvents mainPanel As System.Windows.Forms.Panel
+    Friend WithEvents cancelTray As System.Windows.Forms.Button
+    Friend WithEvents viewTray As System.Windows.Forms.Button
+    Friend WithEvents trayClose As System.Windows.Forms.Button
+    Friend WithEvents letterText As System.Windows.Forms.TextBox
+    Friend WithEvents trayview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents exitmenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents aboutMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents autoStrt As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents helpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents keysSetupMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents shareMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents showCorrectItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents extraMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AlwaysOnTopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SearchWithGoogleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FindEnglishWordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ClearTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents reportMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents openSite As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents exportXML As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents clearT As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents sender As System.Windows.Forms.Timer
-    Friend WithEvents DonateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents faultsTimer As System.Windows.Forms.Timer
+    Friend WithEvents supportMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtMain As System.Windows.Forms.TextBox
+    Friend WithEvents modeIndicator As System.Windows.Forms.Label
+    Friend WithEvents displaySecondary As System.Windows.Forms.TextBox
+    Friend WithEvents displaySuggest As System.Windows.Forms.Label
+    Friend WithEvents displayMain As System.Windows.Forms.Label
+    Friend WithEvents hides As System.Windows.Forms.Button
+    Friend WithEvents btnKeyboard As System.Windows.Forms.Button
+    Friend WithEvents btnSettings As System.Windows.Forms.Button
+    Friend WithEvents shc As System.Windows.Forms.Panel
+    Friend WithEvents labelPanel As System.Windows.Forms.Panel
+    Friend WithEvents labelQWERTY2 As System.Windows.Forms.Label
+    Friend WithEvents labelPTK2 As System.Windows.Forms.Label
+    Friend WithEvents labelADDHCHEH2 As System.Windows.Forms.Label
+    Friend WithEvents labelQWERTY3 As System.Windows.Forms.Label
+    Friend WithEvents labelKBDD2 As System.Windows.Forms.Label
+    Friend WithEvents labelquestion2 As System.Windows.Forms.Label
+    Friend WithEvents textView As System.Windows.Forms.TextBox
+    Friend WithEvents translate_Text As System.Windows.Forms.Label
+    Friend WithEvents language_Detected As System.Windows.Forms.Label
+    Friend WithEvents language_DetectedByTranslate As System.Windows.Forms.Label
+    Friend WithEvents turnOnOffIndicator As System.Windows.Forms.Label
+    Friend WithEvents miniviewAutoSuggestButton As System.Windows.Forms.Button
+    Friend WithEvents miniviewHistoryTimer As System.Windows.Forms.Timer
+    Friend WithEvents _10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _30ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _50ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _70ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _90ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lockPositionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
     ''' Field initializers run when the form is constructed, after the base constructor and before
@@ -96,6 +125,7 @@ Partial Public Class Pencil
     Public lastLetter As String = ""
     Dim _caretPosition As Integer
     Dim _dragOffsetY As Integer
+    Dim _isDragging As Boolean
     Dim _isLetterMode As Boolean = App.EmbeddedData.ReadInt32(7388) <> 0
     Public turnonoff As Integer = App.EmbeddedData.ReadInt32(7392)
     Dim _idleOpacity As Double = App.EmbeddedData.ReadDouble(7396)
