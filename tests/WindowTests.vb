@@ -1,0 +1,69 @@
+Public Class WindowTests
+
+    <Fact>
+    Public Sub AboutShowsTheVersionBesideTheBar()
+        Dim bar = Shown()
+        ' With no room right of the bar, About sits to its left.
+        bar.Location = New Point(Screen.PrimaryScreen.Bounds.Width - bar.Width, 100)
+        Raise(bar.aboutItem, "OnClick", EventArgs.Empty)
+        Dim about = My.Forms.About2
+        Assert.Equal(GetType(Pencil).Assembly.GetName().Version.ToString(), about.VersionLabel.Text)
+        Assert.Equal(New Point(bar.Left - about.Width - 5, 100), about.Location)
+        about.Close()
+    End Sub
+
+    ' The key map sits above the bar where there is room, else below it.
+    <Fact>
+    Public Sub KeyMapDocksAboveOrBelowTheBar()
+        Dim bar = Shown()
+        For Each top In {600, 100}
+            bar.Location = New Point(100, top)
+            Raise(bar.keysSetupMenu, "OnClick", EventArgs.Empty)
+            Dim keyMap = My.Forms.KeyMap
+            Dim expected = If(top = 600, top - keyMap.Height - 10, top + bar.Height + 10)
+            Assert.Equal(New Point(100, expected), keyMap.Location)
+            keyMap.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TipsCopyTheBarsTopMost()
+        Dim bar = Shown()
+        For Each onTop In {False, True}
+            bar.TopMost = onTop
+            Raise(bar.helpMenu, "OnClick", EventArgs.Empty)
+            Assert.Equal(onTop, My.Forms.KeymapTips.TopMost)
+            My.Forms.KeymapTips.Close()
+        Next
+    End Sub
+
+    ' The tutorial steps through its six slides, then ends in the settings window.
+    <Fact>
+    Public Sub TutorialStepsThroughSlidesToSettings()
+        Dim bar = Shown()
+        Raise(bar.helpItem, "OnClick", EventArgs.Empty)
+        Dim tutorial = My.Forms.LearnPencil
+        Dim slides = DirectCast(Field(tutorial, "_images"), Image())
+        For Each slide In slides
+            Raise(tutorial.Button1, "OnClick", EventArgs.Empty)
+            For i = 1 To 3
+                Raise(tutorial.Timer1, "OnTick", EventArgs.Empty)
+            Next
+            Assert.Same(slide, tutorial.Label1.Image)
+        Next
+        Assert.Equal("Finish", tutorial.Button1.Text)
+
+        Dim settingsShown = False
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    settingsShown = My.Forms.Settings.Visible
+                                    If settingsShown Then closer.Stop() : My.Forms.Settings.Close()
+                                End Sub
+        closer.Start()
+        Raise(tutorial.Button1, "OnClick", EventArgs.Empty)
+        ' Closing the settings window saved them: back to the defaults.
+        My.Settings.Reset()
+        Assert.True(settingsShown)
+    End Sub
+
+End Class
