@@ -25,8 +25,11 @@ Public Class About2
 
     'help translate pc
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles ProjectLink.LinkClicked
-
-        System.Diagnostics.Process.Start("mailto:translations@mail.example?Subject=Pencil in your language")
+        Try
+            System.Diagnostics.Process.Start("mailto:translations@mail.example?Subject=Pencil in your language")
+        Catch ex As Exception
+            Dim result As DialogResult = MessageBox.Show("No mail program detected - Write to translations@mail.example manually", "Oops")
+        End Try
 
     End Sub
 
@@ -105,6 +108,10 @@ Public Class About2
 
 
     Private Sub Button1_Click(sender As Object, e As System.EventArgs) Handles SiteButton.Click
-        Dim startinfo As System.Diagnostics.Process = System.Diagnostics.Process.Start("http://wiki.project.example/wiki/Pencil")
+        Try
+            Dim startinfo As System.Diagnostics.Process = System.Diagnostics.Process.Start("http://wiki.project.example/wiki/Pencil")
+        Catch ex As Exception
+            Dim result As DialogResult = MessageBox.Show("No browser detected - Go to my software's page manually", "Oops")
+        End Try
     End Sub
 End Class
