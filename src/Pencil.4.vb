@@ -305,7 +305,7 @@ Partial Public Class Pencil
 
 
 #Region "Window"
-    Private Sub StartDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub StartDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown, mini.MouseDown, secondPanel.MouseDown
         If _dragEnabled Then
             _isDragging = True
             _caretPosition = Cursor.Position.X - Me.Left
@@ -313,14 +313,14 @@ Partial Public Class Pencil
         End If
     End Sub
 
-    Private Sub DragBar(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub DragBar(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove, mini.MouseMove, secondPanel.MouseMove
         If _isDragging Then
             Me.Top = Cursor.Position.Y - _dragOffsetY
             Me.Left = Cursor.Position.X - _caretPosition
         End If
     End Sub
 
-    Private Sub EndDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp
+    Private Sub EndDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp, mini.MouseUp, secondPanel.MouseUp
         _isDragging = False
     End Sub
 
