@@ -1001,6 +1001,7 @@ Partial Public Class Pencil
         '
         '_10ToolStripMenuItem
         '
+        Me._10ToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
         Me._10ToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
         Me._10ToolStripMenuItem.Name = "_10ToolStripMenuItem"
         Me._10ToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
@@ -1008,6 +1009,7 @@ Partial Public Class Pencil
         '
         '_30ToolStripMenuItem
         '
+        Me._30ToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
         Me._30ToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
         Me._30ToolStripMenuItem.Name = "_30ToolStripMenuItem"
         Me._30ToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
@@ -1015,6 +1017,7 @@ Partial Public Class Pencil
         '
         '_50ToolStripMenuItem
         '
+        Me._50ToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
         Me._50ToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
         Me._50ToolStripMenuItem.Name = "_50ToolStripMenuItem"
         Me._50ToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
@@ -1022,6 +1025,7 @@ Partial Public Class Pencil
         '
         '_70ToolStripMenuItem
         '
+        Me._70ToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
         Me._70ToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
         Me._70ToolStripMenuItem.Name = "_70ToolStripMenuItem"
         Me._70ToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
@@ -1029,6 +1033,7 @@ Partial Public Class Pencil
         '
         '_90ToolStripMenuItem
         '
+        Me._90ToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
         Me._90ToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
         Me._90ToolStripMenuItem.Name = "_90ToolStripMenuItem"
         Me._90ToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
@@ -1036,6 +1041,7 @@ Partial Public Class Pencil
         '
         'lockPositionToolStripMenuItem
         '
+        Me.lockPositionToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
         Me.lockPositionToolStripMenuItem.CheckOnClick = True
         Me.lockPositionToolStripMenuItem.ForeColor = System.Drawing.Color.LightGray
         Me.lockPositionToolStripMenuItem.Name = "lockPositionToolStripMenuItem"

@@ -181,13 +181,13 @@ Partial Class VirtualKeyboard
         '
         Me.FirstLabel.Location = New System.Drawing.Point(4, 4)
         Me.FirstLabel.Name = "FirstLabel"
-        Me.FirstLabel.Size = New System.Drawing.Size(340, 16)
+        Me.FirstLabel.AutoSize = True
         '
         'SecondLabel
         '
         Me.SecondLabel.Location = New System.Drawing.Point(350, 4)
         Me.SecondLabel.Name = "SecondLabel"
-        Me.SecondLabel.Size = New System.Drawing.Size(340, 16)
+        Me.SecondLabel.AutoSize = True
         '
         'InputBox
         '
