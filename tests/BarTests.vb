@@ -42,6 +42,7 @@ Public Class BarTests
         Tick(bar)
         Assert.Equal("rem ", bar.txtMain.Text)
         Assert.Equal("", bar.displaySecondary.Text)
+        Assert.False(bar.send)
     End Sub
 
     <Fact>
