@@ -33,10 +33,15 @@ Module Bar
         Next
     End Sub
 
+    ' A click as a person makes it, which also makes the control's window the active one.
+    Sub Click(ByVal control As Control)
+        Dim spot = control.PointToScreen(New Point(5, 5))
+        Process.Start("xdotool", $"mousemove {spot.X} {spot.Y} click 1").WaitForExit()
+    End Sub
+
     ' Keys typed into the bar's box as a person types them: a click gives it the keyboard.
     Sub TypeInBox(ByVal bar As Pencil, ByVal keys As String)
-        Dim box = bar.txtMain.PointToScreen(New Point(5, 5))
-        Process.Start("xdotool", $"mousemove {box.X} {box.Y} click 1").WaitForExit()
+        Click(bar.txtMain)
         Dim wait = Stopwatch.StartNew()
         Do Until bar.txtMain.Focused OrElse wait.ElapsedMilliseconds > 5000
             Application.DoEvents()

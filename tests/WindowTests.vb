@@ -66,4 +66,38 @@ Public Class WindowTests
         Assert.True(settingsShown)
     End Sub
 
+    ' A closed settings dialog keeps no owner, so after the key map that owned it closed,
+    ' the tutorial's end opens it again.
+    <Fact>
+    Public Sub SettingsOpenAgainAfterTheKeyMapCloses()
+        Dim bar = Shown()
+        Dim opened = 0
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    If My.Forms.Settings.Visible Then opened += 1 : My.Forms.Settings.Close()
+                                End Sub
+        closer.Start()
+        ' Others is clicked in a message loop of the program's kind, where a dialog takes the
+        ' active window as its owner.
+        Dim messageLoop As New ApplicationContext()
+        bar.BeginInvoke(Sub()
+                            Raise(bar.keysSetupMenu, "OnClick", EventArgs.Empty)
+                            Click(My.Forms.KeyMap.SettingsButton)
+                            Dim wait = Stopwatch.StartNew()
+                            Do Until opened = 1 OrElse wait.ElapsedMilliseconds > 5000
+                                Application.DoEvents()
+                            Loop
+                            My.Forms.KeyMap.Close()
+                            messageLoop.ExitThread()
+                        End Sub)
+        Application.Run(messageLoop)
+
+        Raise(bar.helpItem, "OnClick", EventArgs.Empty)
+        SetField(My.Forms.LearnPencil, "imageindex", 6)
+        Raise(My.Forms.LearnPencil.Button1, "OnClick", EventArgs.Empty)
+        closer.Stop()
+        My.Settings.Reset()
+        Assert.Equal(2, opened)
+    End Sub
+
 End Class
