@@ -431,6 +431,7 @@ Partial Public Class Pencil
 
 
     Private Sub HandleFormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        notice.Visible = False
         Try
 
             ' The saved clipboard is restored only if the clipboard still holds this form's
