@@ -82,8 +82,15 @@ Public Class WindowTests
         Dim messageLoop As New ApplicationContext()
         bar.BeginInvoke(Sub()
                             Raise(bar.keysSetupMenu, "OnClick", EventArgs.Empty)
-                            Click(My.Forms.KeyMap.SettingsButton)
+                            ' The click waits until the key map is on screen.
+                            Dim painted = False
+                            AddHandler My.Forms.KeyMap.SettingsButton.Paint, Sub() painted = True
                             Dim wait = Stopwatch.StartNew()
+                            Do Until painted OrElse wait.ElapsedMilliseconds > 5000
+                                Application.DoEvents()
+                            Loop
+                            Click(My.Forms.KeyMap.SettingsButton)
+                            wait.Restart()
                             Do Until opened = 1 OrElse wait.ElapsedMilliseconds > 5000
                                 Application.DoEvents()
                             Loop
