@@ -99,9 +99,11 @@ Partial Public Class Pencil
                     _composedText = _composedText.Replace(rgb.Space, "")
                 End If
 
-                ' SendKeys reads +, ^, %, ~, braces and parentheses as key codes, not as literal
-                ' text.
-                SendKeys.Send(_composedText)
+                ' SendKeys reads +, ^, %, ~, braces and parentheses as key codes, so each +, ^, %,
+                ' ~ or brace that the fix-ups above left bare goes in braces; the ~ that ends the
+                ' word is the enter key. Parentheses stay bare: Mono's SendKeys takes no escape
+                ' for them and would lose the whole word.
+                SendKeys.Send(System.Text.RegularExpressions.Regex.Replace(_composedText, "\{[%^+]\}|[+^%~{}](?!$)", Function(m) If(m.Length = 1, "{" & m.Value & "}", m.Value)))
                 SendKeys.Flush()
                 t2State = My.Settings.t2State
             End If

@@ -22,6 +22,11 @@ Public Class BarTests
         Tick(bar)
         Assert.Equal("wuau ", bar.txtMain.Text)
         Assert.Equal("", bar.displaySecondary.Text)
+        ' A + after a ^ is typed, not pressed as Shift (Mono's SendKeys types neither sign).
+        bar.txtMain.Clear()
+        Type(bar, "k^+k ")
+        Tick(bar)
+        Assert.Equal("lala ", bar.txtMain.Text.Replace("^", "").Replace("+", ""))
     End Sub
 
     <Fact>
