@@ -53,10 +53,10 @@ Partial Public Class Pencil
     End Sub
 
     Public Sub setDefaultLocation()
-        ' The form moves home only when X or Y already equals its home coordinate. Example:
-        ' 1920x1080 screen, height 100, gives home (1910, 920).
-        If (Me.Location.X = (Screen.PrimaryScreen.Bounds.Width - 10) = True) Or (Me.Location.Y = Screen.PrimaryScreen.Bounds.Height - (Me.Height + 60)) = True Then _
-        Me.Location = New Point(Screen.PrimaryScreen.Bounds.Width - 10, Screen.PrimaryScreen.Bounds.Height - (Me.Height + 60))
+        ' The form moves home, the primary screen's bottom-right corner, when it is not there.
+        ' Example: 1920x1080 screen, form 300x100, gives home (1610, 920).
+        If (Me.Location.X <> (Screen.PrimaryScreen.Bounds.Width - (Me.Width + 10)) = True) Or (Me.Location.Y <> Screen.PrimaryScreen.Bounds.Height - (Me.Height + 60)) = True Then _
+        Me.Location = New Point(Screen.PrimaryScreen.Bounds.Width - (Me.Width + 10), Screen.PrimaryScreen.Bounds.Height - (Me.Height + 60))
     End Sub
 
     Private Sub UpdateCaretLocation()

@@ -109,8 +109,12 @@ Public Class BarTests
     Public Sub PowerButtonTurnsWatchingOffAndOn()
         Dim bar = Shown()
         bar.turnonoff = 1
+        bar.Location = New Point(100, 100)
         Raise(bar.miniviewU, "OnClick", EventArgs.Empty)
         Assert.Equal(0, bar.turnonoff)
+        ' Off sends the bar home, the screen's bottom-right corner.
+        Dim screen = System.Windows.Forms.Screen.PrimaryScreen.Bounds
+        Assert.Equal(New Point(screen.Width - bar.Width - 10, screen.Height - bar.Height - 60), bar.Location)
         Assert.False(bar.faultsTimer.Enabled)
         Raise(bar.miniviewU, "OnClick", EventArgs.Empty)
         Assert.Equal(1, bar.turnonoff)
