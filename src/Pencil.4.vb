@@ -64,6 +64,8 @@ Partial Public Class Pencil
             ' Reset first, so a failed lookup below never reuses the previous caret position.
             _caretLocation = New Point()
             GetCaretPosition()
+            ' With no caret window the location stays (0,0), which means not found.
+            If _caretInfo.hwndCaret = IntPtr.Zero Then Exit Sub
 
             ' These offsets are still in the caret window's client coordinates. ClientToScreen
             ' converts them next, so the order cannot be swapped.

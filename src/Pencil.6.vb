@@ -162,7 +162,7 @@ Partial Public Class Pencil
                     UpdateCaretLocation()
                     ' A caret at (0,0) is treated as not found.
                     If _caretLocation.X > 0 Or _caretLocation.Y > 0 Then
-                        If getForegroundWindowTitle() = My.Forms.Settings.Text Then
+                        If getForegroundWindowTitle() <> My.Forms.Settings.Text Then
                             autoAdjust()
                         End If
                     Else
