@@ -10,12 +10,14 @@ Partial Public Class VirtualKeyboard
         ' The Finally makes sure the base Dispose always runs, even if disposing the component
         ' list throws.
         Try
-            ' Managed components are released only on an explicit Dispose. On the finalizer path
-            ' they may already be gone, so they are left alone.
+            ' Managed components and the two fonts are released only on an explicit Dispose. On
+            ' the finalizer path they may already be gone, so they are left alone.
             If disposing Then
                 If Not (_components Is Nothing) Then
                     _components.Dispose()
                 End If
+                officeFont.Dispose()
+                unicodeFont.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)
