@@ -123,6 +123,8 @@ Partial Public Class Pencil
             End If
             ApplyFontAndConvert()
         Catch ex As Exception
+            ' The next tick's suggestions start from the first slot again.
+            _suggestionIndex = 0
         Finally
             _isTyping = False
         End Try
