@@ -437,8 +437,8 @@ Partial Public Class Pencil
         Try
 
             ' The saved clipboard is restored only if the clipboard still holds this form's
-            ' composed text, so a later copy by the user is kept.
-            If My.Computer.Clipboard.GetText = _composedText Then
+            ' composed text, so a later copy by the user is kept, and only if one was saved.
+            If My.Computer.Clipboard.GetText = _composedText And My.Settings.clipbd <> "" Then
                 My.Computer.Clipboard.SetText(My.Settings.clipbd)
             End If
 
