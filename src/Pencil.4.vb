@@ -394,9 +394,12 @@ Partial Public Class Pencil
 
 
                     ' Turning off loads the .cur cursor, while turning on loads the animated .ani
-                    ' one, both into the same system cursor ID.
+                    ' one, both in place of the system I-beam (32513). A file that does not load
+                    ' gives no cursor, and the message below says so.
                     Dim cursorPath As String = Application.StartupPath & "\pencil.cur"
-                    Dim result As Integer = SetSystemCursor(LoadCursorFromFile(cursorPath), 32631)
+                    Dim cursorHandle As Integer = LoadCursorFromFile(cursorPath)
+                    If cursorHandle = 0 Then Throw New IO.FileNotFoundException(cursorPath)
+                    Dim result As Integer = SetSystemCursor(cursorHandle, 32513)
 
                 Catch ex As Exception
                     Dim result30 As DialogResult = MessageBox.Show("Can't find the mouse cursor file in your Pencil directory.")
@@ -418,7 +421,9 @@ Partial Public Class Pencil
 
 
                     Dim cursorPath As String = Application.StartupPath & "\pencil.ani"
-                    Dim result As Integer = SetSystemCursor(LoadCursorFromFile(cursorPath), 32631)
+                    Dim cursorHandle As Integer = LoadCursorFromFile(cursorPath)
+                    If cursorHandle = 0 Then Throw New IO.FileNotFoundException(cursorPath)
+                    Dim result As Integer = SetSystemCursor(cursorHandle, 32513)
                 Catch ex As Exception
                     Dim result30 As DialogResult = MessageBox.Show("Can't find the mouse cursor file in your Pencil directory.")
 
