@@ -5,7 +5,7 @@ Public Class KeyMap
 #Region "Fields"
 
     Private Const CS_DROPSHADOW As Integer = &H20000 ' Class style that draws a shadow under the window.
-    Private IsKeyMapTopMost As Boolean = True
+    Private dragEnabled As Boolean = True
     Dim isDrag As Boolean
     Dim px As Integer
     Dim py As Integer
@@ -75,7 +75,7 @@ Public Class KeyMap
 
 
     Private Sub KeyMap_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        If IsKeyMapTopMost = True Then
+        If dragEnabled = True Then
             isDrag = True
             ' Cursor offset from the window's top-left, e.g. cursor X 500 and Left 450 give px 50,
             ' so the grab point stays under the cursor.

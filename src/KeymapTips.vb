@@ -35,14 +35,14 @@ Public Class KeymapTips
   End Sub
 
   Private _isDragged As Boolean
-  Private _flag As Boolean = True
+  Private _dragEnabled As Boolean = True
   Private _baseX As Integer
   Private _baseY As Integer
 
   Private Sub KeymapTips_MouseDown(sender As Object, e As MouseEventArgs) Handles _
     Me.MouseDown
 
-    If _flag Then
+    If _dragEnabled Then
       _isDragged = True
       ' Cursor offset from the form corner, e.g. cursor X 500 with Left 300 keeps 200, so the grab
       ' point follows the mouse.

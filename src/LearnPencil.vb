@@ -1,5 +1,5 @@
 Public Class LearnPencil
-    Private move As Boolean = True, mousedown As Boolean, dragx As Integer, dragy As Integer
+    Private dragEnabled As Boolean = True, dragging As Boolean, dragx As Integer, dragy As Integer
     Private Const CS_DROPSHADOW = &H20000
     Private buttonp As Integer = 0, imageindex As Integer = 0
 
@@ -23,19 +23,19 @@ Public Class LearnPencil
     End Property
 
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
-        If mousedown = True Then
+        If dragging = True Then
             Me.Top() = (Windows.Forms.Cursor.Position.Y - dragy)
             Me.Left() = (Windows.Forms.Cursor.Position.X - dragx)
         End If
     End Sub
 
     Private Sub PictureBox1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
-        mousedown = False
+        dragging = False
     End Sub
 
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
-        If move = True Then
-            mousedown = True
+        If dragEnabled = True Then
+            dragging = True
             ' Offset kept in screen coordinates so the grab point stays fixed while the form
             ' moves.
             dragx = (Windows.Forms.Cursor.Position.X - Me.Left())

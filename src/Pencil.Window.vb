@@ -310,7 +310,7 @@ Partial Public Class Pencil
     Private Sub StartDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown, mini.MouseDown, secondPanel.MouseDown
         If _dragEnabled Then
             _isDragging = True
-            _caretPosition = Cursor.Position.X - Me.Left
+            _dragOffsetX = Cursor.Position.X - Me.Left
             _dragOffsetY = Cursor.Position.Y - Me.Top
         End If
     End Sub
@@ -318,7 +318,7 @@ Partial Public Class Pencil
     Private Sub DragBar(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove, mini.MouseMove, secondPanel.MouseMove
         If _isDragging Then
             Me.Top = Cursor.Position.Y - _dragOffsetY
-            Me.Left = Cursor.Position.X - _caretPosition
+            Me.Left = Cursor.Position.X - _dragOffsetX
         End If
     End Sub
 

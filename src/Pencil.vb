@@ -123,7 +123,7 @@ Partial Public Class Pencil
     Dim _selectionLength As Integer = App.EmbeddedData.ReadInt32(7380)
     Public send As Boolean = App.EmbeddedData.ReadInt32(7384) <> 0
     Public lastLetter As String = ""
-    Dim _caretPosition As Integer
+    Dim _dragOffsetX As Integer
     Dim _dragOffsetY As Integer
     Dim _isDragging As Boolean
     Dim _isLetterMode As Boolean = App.EmbeddedData.ReadInt32(7388) <> 0

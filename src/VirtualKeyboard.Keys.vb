@@ -2,7 +2,7 @@ Partial Public Class VirtualKeyboard
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Fields of this keyboard window. _caretIndex holds the horizontal pointer offset during a
+    ''' Fields of this keyboard window. _dragOffsetX holds the horizontal pointer offset during a
     ''' drag, and _dragOffsetY holds the vertical one. officeFont and unicodeFont must be assigned
     ''' before Load, because FadeIn applies one of them to the preview.
     ''' </summary>
@@ -77,12 +77,12 @@ Partial Public Class VirtualKeyboard
     ''' <summary>
     ''' A drag starts only while _isDragEnabled is True. The pointer's offset from the form's
     ''' top-left corner is stored in screen coordinates. For example, with Left = 100 and the
-    ''' pointer at X = 130, _caretIndex is 30.
+    ''' pointer at X = 130, _dragOffsetX is 30.
     ''' </summary>
     Private Sub StartDragFromPointer(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TitlePanel.MouseDown
         If _isDragEnabled = True Then
             _isDragging = True
-            _caretIndex = Cursor.Position.X - Me.Left
+            _dragOffsetX = Cursor.Position.X - Me.Left
             _dragOffsetY = Cursor.Position.Y - Me.Top
         End If
     End Sub
@@ -93,7 +93,7 @@ Partial Public Class VirtualKeyboard
         ' Continuing the example, if the pointer moves to X = 200, Left becomes 170.
         If _isDragging = True Then
             Me.Top = Cursor.Position.Y - _dragOffsetY
-            Me.Left = Cursor.Position.X - _caretIndex
+            Me.Left = Cursor.Position.X - _dragOffsetX
 
         End If
         ' Runs on every move over TitlePanel, whether or not a drag is active.
@@ -116,21 +116,18 @@ Partial Public Class VirtualKeyboard
     Private Sub DragForm(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles KeysPanel.MouseMove
         If _isDragging = True Then
             Me.Top = Cursor.Position.Y - _dragOffsetY
-            Me.Left = Cursor.Position.X - _caretIndex
+            Me.Left = Cursor.Position.X - _dragOffsetX
         End If
     End Sub
 
-    ''' <summary>
-    ''' Despite the name, this ends a drag that was started on KeysPanel.
-    ''' </summary>
-    Private Sub BeginDragTracking(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles KeysPanel.MouseUp
+    Private Sub EndDragFromSurface(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles KeysPanel.MouseUp
         _isDragging = False
     End Sub
 
     Private Sub StartDragFromSurface(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles KeysPanel.MouseDown
         If _isDragEnabled = True Then
             _isDragging = True
-            _caretIndex = Cursor.Position.X - Me.Left
+            _dragOffsetX = Cursor.Position.X - Me.Left
             _dragOffsetY = Cursor.Position.Y - Me.Top
         End If
     End Sub

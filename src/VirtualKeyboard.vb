@@ -107,10 +107,7 @@ Partial Public Class VirtualKeyboard
     ''' </summary>
     Dim _isDragEnabled As Boolean
     Dim _isDragging As Boolean
-    Dim _caretIndex As Integer
-    ''' <summary>
-    ''' Only a vertical offset is kept for dragging.
-    ''' </summary>
+    Dim _dragOffsetX As Integer
     Dim _dragOffsetY As Integer
     Const ExtraStyleMask As Integer = &H20000
     Dim _singlishConverter As ConvertSinglish
