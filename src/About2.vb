@@ -15,7 +15,7 @@ Public Class About2
         End Get
     End Property
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles WebsiteLink.LinkClicked
+    Private Sub WebsiteLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles WebsiteLink.LinkClicked
         Try
             System.Diagnostics.Process.Start("http://project.example/pencil/")
         Catch ex As Exception
@@ -24,7 +24,7 @@ Public Class About2
     End Sub
 
     'help translate pc
-    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles ProjectLink.LinkClicked
+    Private Sub ProjectLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles ProjectLink.LinkClicked
         Try
             System.Diagnostics.Process.Start("mailto:translations@mail.example?Subject=Pencil in your language")
         Catch ex As Exception
@@ -37,7 +37,7 @@ Public Class About2
     '                               positionner l'about---------------------
 
     'place the label in a proper position to your desktop
-    Private Function ApplicationGetLocation() As Integer
+    Private Function GetTargetTop() As Integer
         Dim targetYPosition As Integer
 
 
@@ -54,17 +54,17 @@ Public Class About2
     End Function
 
     'this is the form load event handler procedure
-    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub About2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'get "secondary" screen to screen available
         Dim targetXPosition As Integer
         ' Not enough room right of Pencil, so sit 5 px to its left. Example: width 1920,
         ' X 1500, width 300 leaves 120 < 512, so X = 1500 - 517 = 983.
         If (Screen.PrimaryScreen.Bounds.Width - (Pencil.Location.X + Pencil.Width) < Width) Then
             targetXPosition = Pencil.Location.X - (Width + 5)
-            Me.Location = New Point(targetXPosition, ApplicationGetLocation())
+            Me.Location = New Point(targetXPosition, GetTargetTop())
         Else
             targetXPosition = Pencil.Location.X + Pencil.Width + 5
-            Me.Location = New Point(targetXPosition, ApplicationGetLocation())
+            Me.Location = New Point(targetXPosition, GetTargetTop())
         End If
 
         'show version number (that appear also in the assemblyinfo)
@@ -91,7 +91,7 @@ Public Class About2
 
     'this is the form mouse click event handler procedure
     'if the form is clicked, then the form should close
-    Private Sub AboutBox1_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+    Private Sub About2_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
 
         'fade transition
         Dim fade_off As Integer = 10
@@ -107,7 +107,7 @@ Public Class About2
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As System.EventArgs) Handles SiteButton.Click
+    Private Sub SiteButton_Click(sender As Object, e As System.EventArgs) Handles SiteButton.Click
         Try
             Dim startinfo As System.Diagnostics.Process = System.Diagnostics.Process.Start("http://wiki.project.example/wiki/Pencil")
         Catch ex As Exception

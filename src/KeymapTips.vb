@@ -66,7 +66,7 @@ Public Class KeymapTips
     End If
   End Sub
 
-  Private Sub Me_Load(sender As Object, e As EventArgs) Handles _
+  Private Sub KeymapTips_Load(sender As Object, e As EventArgs) Handles _
         Me.Load
 
     ' Show the form before fading so each opacity step is drawn; Refresh repaints since the loop

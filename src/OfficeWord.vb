@@ -1,5 +1,5 @@
 Public Class OfficeWord
-    Private Sub OfficeWord_Activated(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub OfficeWord_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Load runs before display; showing now makes the fade visible.
         Me.Show()
         ' Opacity 0 to 1.0 in eleven 15 ms steps.

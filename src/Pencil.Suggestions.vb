@@ -130,7 +130,7 @@ Partial Public Class Pencil
         End Try
     End Sub
 
-    Private Sub OnToggleChanged(sender As Object, e As EventArgs) Handles trayTimer.Tick
+    Private Sub OnPositionTick(sender As Object, e As EventArgs) Handles trayTimer.Tick
 
         ' Automatic placement runs only when turnonoff is exactly 1. The menu flag is updated on
         ' every tick either way.

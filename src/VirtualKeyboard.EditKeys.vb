@@ -3,57 +3,50 @@ Partial Public Class VirtualKeyboard
 
     ''' <summary>
     ''' Wired to MouseMove, not Click, so this runs on every pointer movement over the key. Each of
-    ''' the eleven key handlers passes its own control and a string-table entry to checkKeyPress.
+    ''' the eleven key handlers passes its own control and a string-table entry to ShowHelp.
     ''' </summary>
-    Private Sub OnVirtualKey1Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey1.MouseMove
-        checkKeyPress(VirtualKey1, App.StringTable.ReadString(41420))
+    Private Sub OnVirtualKey1MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey1.MouseMove
+        ShowHelp(VirtualKey1, App.StringTable.ReadString(41420))
     End Sub
 
-    Private Sub OnVirtualKey2Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey2.MouseMove
-        checkKeyPress(VirtualKey2, App.StringTable.ReadString(41431))
+    Private Sub OnVirtualKey2MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey2.MouseMove
+        ShowHelp(VirtualKey2, App.StringTable.ReadString(41431))
     End Sub
 
-    Private Sub OnVirtualKey3Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey3.MouseMove
-        checkKeyPress(VirtualKey3, App.StringTable.ReadString(41440))
+    Private Sub OnVirtualKey3MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey3.MouseMove
+        ShowHelp(VirtualKey3, App.StringTable.ReadString(41440))
     End Sub
 
-    Private Sub OnVirtualKey4Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey4.MouseMove
-        checkKeyPress(VirtualKey4, App.StringTable.ReadString(41449))
+    Private Sub OnVirtualKey4MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey4.MouseMove
+        ShowHelp(VirtualKey4, App.StringTable.ReadString(41449))
     End Sub
 
-    Private Sub OnVirtualKey5Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey5.MouseMove
-        checkKeyPress(VirtualKey5, App.StringTable.ReadString(41458))
+    Private Sub OnVirtualKey5MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey5.MouseMove
+        ShowHelp(VirtualKey5, App.StringTable.ReadString(41458))
     End Sub
 
-    Private Sub OnVirtualKey6Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey6.MouseMove
-        checkKeyPress(VirtualKey6, App.StringTable.ReadString(41473))
+    Private Sub OnVirtualKey6MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey6.MouseMove
+        ShowHelp(VirtualKey6, App.StringTable.ReadString(41473))
     End Sub
 
-    Private Sub OnVirtualKey7Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey7.MouseMove
-        checkKeyPress(VirtualKey7, App.StringTable.ReadString(41484))
+    Private Sub OnVirtualKey7MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey7.MouseMove
+        ShowHelp(VirtualKey7, App.StringTable.ReadString(41484))
     End Sub
 
-    Private Sub OnVirtualKey8Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey8.MouseMove
-        checkKeyPress(VirtualKey8, App.StringTable.ReadString(41495))
+    Private Sub OnVirtualKey8MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey8.MouseMove
+        ShowHelp(VirtualKey8, App.StringTable.ReadString(41495))
     End Sub
 
-    Private Sub OnVirtualKey9Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey9.MouseMove
-        checkKeyPress(VirtualKey9, App.StringTable.ReadString(41504))
+    Private Sub OnVirtualKey9MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey9.MouseMove
+        ShowHelp(VirtualKey9, App.StringTable.ReadString(41504))
     End Sub
 
-    Private Sub OnVirtualKey10Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey10.MouseMove
-        checkKeyPress(VirtualKey10, App.StringTable.ReadString(41513))
+    Private Sub OnVirtualKey10MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey10.MouseMove
+        ShowHelp(VirtualKey10, App.StringTable.ReadString(41513))
     End Sub
 
-    Private Sub OnVirtualKey11Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey11.MouseMove
-        checkKeyPress(VirtualKey11, App.StringTable.ReadString(41522))
-    End Sub
-
-    ''' <summary>
-    ''' Shows the key's caption and its help text, as ShowHelp does for the symbol keys.
-    ''' </summary>
-    Private Sub checkKeyPress(ByVal key As Button, ByVal text As String)
-        ShowHelp(key, text)
+    Private Sub OnVirtualKey11MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles VirtualKey11.MouseMove
+        ShowHelp(VirtualKey11, App.StringTable.ReadString(41522))
     End Sub
 
     Private Sub OnBackspaceClick(ByVal sender As Object, ByVal e As EventArgs) Handles BackspaceButton.Click
