@@ -18,7 +18,7 @@ Partial Public Class Pencil
             _composedText = displaySuggest.Text & lastLetter
 
             'move to the page1 when search text box is clicked 
-            If modeIndicator.Text = rgb.全 Then
+            If modeIndicator.Text = TextCodes.PassThroughMode Then
                 t2State = My.Settings.searchbox
             Else
                 If encodeLetters = True Then
@@ -48,11 +48,11 @@ Partial Public Class Pencil
                 If check = My.Settings.Unicode Then
                     ' In Unicode mode all five long forms are replaced every time, not only the
                     ' first match.
-                    _composedText = _composedText.Replace(rgb.long1, rgb.hal1)
-                    _composedText = _composedText.Replace(rgb.long2, rgb.hal2)
-                    _composedText = _composedText.Replace(rgb.long3, rgb.hal3)
-                    _composedText = _composedText.Replace(rgb.long4, rgb.hal4)
-                    _composedText = _composedText.Replace(rgb.long5, rgb.hal5)
+                    _composedText = _composedText.Replace(TextCodes.HalYa, TextCodes.Yansaya)
+                    _composedText = _composedText.Replace(TextCodes.HalRa, TextCodes.Rakaransaya)
+                    _composedText = _composedText.Replace(TextCodes.KaHalSsa, TextCodes.KaSsaJoined)
+                    _composedText = _composedText.Replace(TextCodes.JaHalNya, TextCodes.Gnya)
+                    _composedText = _composedText.Replace(TextCodes.DaHalDha, TextCodes.DaDhaJoined)
 
                 ElseIf check = My.Settings.ASCII Then
 
@@ -60,43 +60,43 @@ Partial Public Class Pencil
                     ' on each commit. Changing the order changes which replacement wins.
                     If _composedText.Contains("\oa") = True Then
                         _composedText = _composedText.Replace("\oa", "\oas")
-                    ElseIf _composedText.Contains(rgb.long1) = True Then
-                        _composedText = _composedText.Replace(rgb.long1, rgb.hal1)
+                    ElseIf _composedText.Contains(TextCodes.HalYa) = True Then
+                        _composedText = _composedText.Replace(TextCodes.HalYa, TextCodes.Yansaya)
                     ElseIf _composedText.Contains("QW") = True Then
                         _composedText = _composedText.Replace("QW", "Qh")
                     End If
 
-                    'replace bk, bkv bkv with fm Abhaya codes
-                    If _composedText.Contains(rgb.bk) = True Then
-                        _composedText = _composedText.Replace(rgb.bk, rgb.dk)
-                    ElseIf _composedText.Contains(rgb.bkv) = True Then
-                        _composedText = _composedText.Replace(rgb.bkv, rgb.dkv)
-                    ElseIf _composedText.Contains(rgb.famu) = True Then
-                        _composedText = _composedText.Replace(rgb.famu, rgb.fabha)
+                    'replace ra with the u or uu sign, or hal and ra, with fm Abhaya codes
+                    If _composedText.Contains(TextCodes.FmRaU) = True Then
+                        _composedText = _composedText.Replace(TextCodes.FmRaU, TextCodes.FmRaUGlyph)
+                    ElseIf _composedText.Contains(TextCodes.FmRaUu) = True Then
+                        _composedText = _composedText.Replace(TextCodes.FmRaUu, TextCodes.FmRaUuGlyph)
+                    ElseIf _composedText.Contains(TextCodes.FmHalRa) = True Then
+                        _composedText = _composedText.Replace(TextCodes.FmHalRa, TextCodes.FmRakaransaya)
                     End If
 
                     ' The same rule holds here: only the first match in this group is replaced.
-                    If _composedText.Contains(rgb.f) = True Then
-                        _composedText = _composedText.Replace(rgb.f, rgb.f2)
-                    ElseIf _composedText.Contains(rgb.famuu) = True Then
-                        _composedText = _composedText.Replace(rgb.famuu, rgb.ababa)
-                    ElseIf _composedText.Contains(rgb.fmu) = True Then
-                        _composedText = _composedText.Replace(rgb.fmu, rgb.fmuu1)
+                    If _composedText.Contains(TextCodes.Percent) = True Then
+                        _composedText = _composedText.Replace(TextCodes.Percent, TextCodes.PercentEscaped)
+                    ElseIf _composedText.Contains(TextCodes.Caret) = True Then
+                        _composedText = _composedText.Replace(TextCodes.Caret, TextCodes.CaretEscaped)
+                    ElseIf _composedText.Contains(TextCodes.Plus) = True Then
+                        _composedText = _composedText.Replace(TextCodes.Plus, TextCodes.PlusEscaped)
                     End If
 
                     ' These replacements always run in ASCII mode, whatever the chains above
                     ' matched.
-                    _composedText = _composedText.Replace(rgb.long2, rgb.hal2)
-                    _composedText = _composedText.Replace(rgb.long3, rgb.hal3)
-                    _composedText = _composedText.Replace(rgb.long4, rgb.hal4)
-                    _composedText = _composedText.Replace(rgb.long5, rgb.hal5)
+                    _composedText = _composedText.Replace(TextCodes.HalRa, TextCodes.Rakaransaya)
+                    _composedText = _composedText.Replace(TextCodes.KaHalSsa, TextCodes.KaSsaJoined)
+                    _composedText = _composedText.Replace(TextCodes.JaHalNya, TextCodes.Gnya)
+                    _composedText = _composedText.Replace(TextCodes.DaHalDha, TextCodes.DaDhaJoined)
                 End If
                 'replace enter key with enter
                 If enterKey = True Then
                     enterKey = My.Settings.enterKey
-                    ' With the enter key, rgb.Space is stripped before sending. enterKey is then
+                    ' With the enter key, TextCodes.Space is stripped before sending. enterKey is then
                     ' reset from settings so this applies only once.
-                    _composedText = _composedText.Replace(rgb.Space, "")
+                    _composedText = _composedText.Replace(TextCodes.Space, "")
                 End If
 
                 ' SendKeys reads +, ^, %, ~, braces and parentheses as key codes, so each +, ^, %,
@@ -133,10 +133,10 @@ Partial Public Class Pencil
         ' With empty input the preview is left as it was.
         If displaySecondary.Text <> "" Then
 
-            If modeIndicator.Text = rgb.全 Then
+            If modeIndicator.Text = TextCodes.PassThroughMode Then
                 t2State = My.Settings.searchbox
                 If displaySuggest.Font.FontFamily.Equals(_defaultFont.FontFamily) = False Then displaySuggest.Font = _defaultFont
-                displaySuggest.Text = displaySecondary.Text & rgb.Space
+                displaySuggest.Text = displaySecondary.Text & TextCodes.Space
             ElseIf check = My.Settings.ASCII Then
 
                 ' The font is set only when the family differs. The labels follow it only on such
@@ -200,7 +200,7 @@ Partial Public Class Pencil
 
     'After calculation
     Private Sub UpdateLabelVisibility()
-        If displaySecondary.Text = "" Or displaySecondary.Text = rgb.Space Then
+        If displaySecondary.Text = "" Or displaySecondary.Text = TextCodes.Space Then
             If labelPanel.Visible = True Then
                 hideLabels()
                 labelPanel.Visible = False

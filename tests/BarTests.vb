@@ -53,7 +53,7 @@ Public Class BarTests
     <Fact>
     Public Sub PassThroughModeKeepsTheText()
         Dim bar = Fresh()
-        bar.modeIndicator.Text = rgb.全
+        bar.modeIndicator.Text = TextCodes.PassThroughMode
         Type(bar, "amma")
         Tick(bar)
         Assert.Equal("amma ", bar.displaySuggest.Text)
