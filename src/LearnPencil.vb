@@ -1,7 +1,7 @@
 Public Class LearnPencil
     Private dragEnabled As Boolean = True, dragging As Boolean, dragx As Integer, dragy As Integer
     Private Const CS_DROPSHADOW = &H20000
-    Private buttonp As Integer = 0, imageindex As Integer = 0
+    Private targetX As Integer = 0, imageindex As Integer = 0
 
     Private _images As Image() = New Image() _
     {
@@ -63,7 +63,7 @@ Public Class LearnPencil
         ' _images holds six slides, so imageindex 0 to 5 stays a valid index for the tick that
         ' follows.
         If imageindex < 6 Then
-            buttonp = 0
+            targetX = 0
             Timer1.Start()
         Else
             ' 51 steps at 30 ms, about 1.5 s, blocking the UI thread.
@@ -80,17 +80,17 @@ Public Class LearnPencil
     End Sub
 
     ''' <summary>
-    ''' Two phases. While buttonp is 0 the slide steps 200 px right until past 0, then the next
+    ''' Two phases. While targetX is 0 the slide steps 200 px right until past 0, then the next
     ''' image is loaded at 510 with 550 as target. From -7 that runs 193, swap, 510, 710.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        If Label1.Location.X < buttonp Then
+        If Label1.Location.X < targetX Then
             Label1.Location = New Point(Label1.Location.X + 200, Label1.Location.Y)
-        ElseIf buttonp = 0 And Label1.Location.X > buttonp Then
+        ElseIf targetX = 0 And Label1.Location.X > targetX Then
             Timer1.Stop()
             Label1.Image = _images(imageindex)
             Label1.Location = New Point(510, Label1.Location.Y)
-            buttonp = 550
+            targetX = 550
             Timer1.Start()
             imageindex += 1
         End If

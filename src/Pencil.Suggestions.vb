@@ -17,12 +17,12 @@ Partial Public Class Pencil
 
                         ' The match test is strict: the entry must begin with the typed text, so
                         ' Contains above is only a coarse filter.
-                        _lastWindowTitle = engList(i).Substring(0, displaySecondary.Text.Length)
-                        _lastWindowTitle = _lastWindowTitle.Trim
-                        If _lastWindowTitle.Equals(displaySecondary.Text) Then
-                            ' check picks the source for the shown word: 0 reads officeWordList,
-                            ' any other value reads list.
-                            If check = 0 Then
+                        _entryPrefix = engList(i).Substring(0, displaySecondary.Text.Length)
+                        _entryPrefix = _entryPrefix.Trim
+                        If _entryPrefix.Equals(displaySecondary.Text) Then
+                            ' outputEncoding picks the source for the shown word: 0 reads
+                            ' officeWordList, any other value reads list.
+                            If outputEncoding = 0 Then
                                 ' Matches fill the slots w1 to w6 in order. A numberOfWords above
                                 ' 6 fills no more than six slots, and a value below 1 never stops
                                 ' the scan early.
@@ -91,13 +91,13 @@ Partial Public Class Pencil
                 End If
             Next
             ' The argument is the number of slots filled.
-            sortWord(_suggestionIndex)
+            clearSlotsFrom(_suggestionIndex)
             _suggestionIndex = 0
-            _lastWindowTitle = ""
+            _entryPrefix = ""
         End If
     End Sub
     ' Slots past count are emptied and hidden, so no older word stays showing.
-    Private Sub sortWord(ByVal count As Integer)
+    Private Sub clearSlotsFrom(ByVal count As Integer)
         Dim slots() As Label = {word11, word22, word33, word44, word55, word66}
         For i As Integer = count To slots.Length - 1
             slots(i).Text = ""

@@ -45,7 +45,7 @@ Partial Public Class Pencil
                 'The following inputs are replaced with FM Abhaya unicode codes
 
                 'replace semi cons in FM Abhaya
-                If check = My.Settings.Unicode Then
+                If outputEncoding = My.Settings.Unicode Then
                     ' In Unicode mode all five long forms are replaced every time, not only the
                     ' first match.
                     _composedText = _composedText.Replace(TextCodes.HalYa, TextCodes.Yansaya)
@@ -54,7 +54,7 @@ Partial Public Class Pencil
                     _composedText = _composedText.Replace(TextCodes.JaHalNya, TextCodes.Gnya)
                     _composedText = _composedText.Replace(TextCodes.DaHalDha, TextCodes.DaDhaJoined)
 
-                ElseIf check = My.Settings.ASCII Then
+                ElseIf outputEncoding = My.Settings.ASCII Then
 
                     ' Because this is an ElseIf chain, only the first matching pattern is replaced
                     ' on each commit. Changing the order changes which replacement wins.
@@ -137,7 +137,7 @@ Partial Public Class Pencil
                 t2State = My.Settings.searchbox
                 If displaySuggest.Font.FontFamily.Equals(_defaultFont.FontFamily) = False Then displaySuggest.Font = _defaultFont
                 displaySuggest.Text = displaySecondary.Text & TextCodes.Space
-            ElseIf check = My.Settings.ASCII Then
+            ElseIf outputEncoding = My.Settings.ASCII Then
 
                 ' The font is set only when the family differs. The labels follow it only on such
                 ' a switch.
@@ -151,7 +151,7 @@ Partial Public Class Pencil
                     labelquestion2.Font = _secondaryFont
                 End If
                 displaySuggest.Text = _office.sinhala(displaySecondary.Text)
-            ElseIf check = My.Settings.Unicode Then
+            ElseIf outputEncoding = My.Settings.Unicode Then
                 If displaySuggest.Font.FontFamily.Equals(_tertiaryFont.FontFamily) = False Then
                     displaySuggest.Font = _tertiaryFont
                     labelQWERTY2.Font = _tertiaryFont
@@ -169,7 +169,7 @@ Partial Public Class Pencil
     End Sub
 
     'Keys typed in the bar's box
-    Private Sub OnKeyTyped(ByVal window As IntPtr, ByVal key As Char) Handles K.KeyTyped
+    Private Sub OnKeyTyped(ByVal window As IntPtr, ByVal key As Char) Handles KeyboardHook.KeyTyped
         If _isTyping Or window <> txtMain.Handle Then Exit Sub
         If key = " "c Or key = ControlChars.Cr Then
             ' Space or enter ends the word, and CommitSuggestion types it on the next tick.

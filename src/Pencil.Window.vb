@@ -147,7 +147,7 @@ Partial Public Class Pencil
         engList = App.Resources2.EnglishWords.Split(ControlChars.Lf)
         list = App.Resources2.WordList.Split(ControlChars.Lf)
         officeWordList = App.Resources2.OfficeWordList.Split(ControlChars.Lf)
-        K.SetHook()
+        KeyboardHook.SetHook()
         setProperties()
     End Sub
 
@@ -452,7 +452,7 @@ Partial Public Class Pencil
             faultsTimer.Stop()
             miniviewHistoryTimer.Stop()
 
-            K.DiposeHook()
+            KeyboardHook.DisposeHook()
 
             ' The system cursor is reset to the .cur file whether or not watching was on.
             Dim path As String = Application.StartupPath & "\pencil.cur"

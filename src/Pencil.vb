@@ -110,7 +110,7 @@ Partial Public Class Pencil
     Public t2State As Boolean = App.EmbeddedData.ReadInt32(7352) <> 0
     Public enterKey As Boolean = App.EmbeddedData.ReadInt32(7356) <> 0
     Dim _targetWindow As IntPtr
-    Dim _lastWindowTitle As String
+    Dim _entryPrefix As String
     Public autoPosition As Boolean = App.EmbeddedData.ReadInt32(7360) <> 0
     Dim _suggestionIndex As Integer = App.EmbeddedData.ReadInt32(7364)
     Public officeWordList() As String
@@ -138,7 +138,7 @@ Partial Public Class Pencil
 
     Dim _office As New Office
 
-    Public check As Integer = App.EmbeddedData.ReadInt32(7412)
+    Public outputEncoding As Integer = App.EmbeddedData.ReadInt32(7412)
 
     Dim _firstSuggestion As String
     Dim _secondSuggestion As String
@@ -148,9 +148,10 @@ Partial Public Class Pencil
     Dim _wordEnd As Integer
 
     ''' <summary>
-    ''' WithEvents lets handlers use a Handles clause on K; the instance exists from construction.
+    ''' WithEvents lets handlers use a Handles clause on KeyboardHook; the instance exists from
+    ''' construction.
     ''' </summary>
-    Friend WithEvents K As New Keyboard
+    Friend WithEvents KeyboardHook As New Keyboard
 
     Public numberOfWords As Integer
 

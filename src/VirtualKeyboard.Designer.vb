@@ -160,7 +160,7 @@ Partial Class VirtualKeyboard
         Me.Button74 = New System.Windows.Forms.Button()
         Me.KeyboardPanel = New System.Windows.Forms.Panel()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
-        Me.ToolTip1 = New System.Windows.Forms.Label()
+        Me.KeyNameLabel = New System.Windows.Forms.Label()
         Me.help = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
@@ -1081,7 +1081,7 @@ Partial Class VirtualKeyboard
         '
         'KeyboardPanel
         '
-        Me.KeyboardPanel.Controls.AddRange(New System.Windows.Forms.Control() {Me.RichTextBox1, Me.ToolTip1, Me.help})
+        Me.KeyboardPanel.Controls.AddRange(New System.Windows.Forms.Control() {Me.RichTextBox1, Me.KeyNameLabel, Me.help})
         Me.KeyboardPanel.Name = "KeyboardPanel"
         Me.KeyboardPanel.Size = New System.Drawing.Size(736, 90)
         '
@@ -1090,11 +1090,11 @@ Partial Class VirtualKeyboard
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(360, 86)
         '
-        'ToolTip1
+        'KeyNameLabel
         '
-        Me.ToolTip1.Location = New System.Drawing.Point(370, 4)
-        Me.ToolTip1.Name = "ToolTip1"
-        Me.ToolTip1.Size = New System.Drawing.Size(360, 20)
+        Me.KeyNameLabel.Location = New System.Drawing.Point(370, 4)
+        Me.KeyNameLabel.Name = "KeyNameLabel"
+        Me.KeyNameLabel.Size = New System.Drawing.Size(360, 20)
         '
         'help
         '
@@ -1218,7 +1218,7 @@ Partial Class VirtualKeyboard
     Friend WithEvents Button73 As System.Windows.Forms.Button
     Friend WithEvents Button74 As System.Windows.Forms.Button
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
-    Friend WithEvents ToolTip1 As System.Windows.Forms.Label
+    Friend WithEvents KeyNameLabel As System.Windows.Forms.Label
     Friend WithEvents help As System.Windows.Forms.Label
     Friend WithEvents KeyButton014 As System.Windows.Forms.Button
     Friend WithEvents KeyLayoutPanel As System.Windows.Forms.FlowLayoutPanel

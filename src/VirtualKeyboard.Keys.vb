@@ -64,10 +64,10 @@ Partial Public Class VirtualKeyboard
         ' preview and writes the same text back to Pencil.displaySecondary.
         InputBox.Text = Pencil.displaySecondary.Text
         ' Runs after that TextChanged pass. It sets the preview font; the preview text it sets is
-        ' the same the handler wrote, as both pick the converter by Pencil.check alike.
-        If Pencil.check = 0 Then
+        ' the same the handler wrote, as both pick the converter by Pencil.outputEncoding alike.
+        If Pencil.outputEncoding = 0 Then
             PreviewLabel.Font = officeFont
-            PreviewLabel.Text = _officeAutomation.sinhala(InputBox.Text)
+            PreviewLabel.Text = _office.sinhala(InputBox.Text)
         Else
             PreviewLabel.Font = unicodeFont
             PreviewLabel.Text = _singlishConverter.unicode(InputBox.Text)
@@ -137,8 +137,8 @@ Partial Public Class VirtualKeyboard
     ''' converts the whole text each time, so the cost grows with the text length.
     ''' </summary>
     Private Sub SyncTextToConverted(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputBox.TextChanged
-        If Pencil.check = 0 Then
-            PreviewLabel.Text = _officeAutomation.sinhala(InputBox.Text)
+        If Pencil.outputEncoding = 0 Then
+            PreviewLabel.Text = _office.sinhala(InputBox.Text)
         Else
             PreviewLabel.Text = _singlishConverter.unicode(InputBox.Text)
         End If

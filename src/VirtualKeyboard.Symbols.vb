@@ -111,7 +111,7 @@ Partial Public Class VirtualKeyboard
     ''' changes the name shown here. The help label gets the explanation passed in.
     ''' </summary>
     Private Sub ShowHelp(ByVal button As Button, ByVal text As String)
-        ToolTip1.Text = button.Text
+        KeyNameLabel.Text = button.Text
         help.Text = text
     End Sub
 
@@ -198,14 +198,14 @@ Partial Public Class VirtualKeyboard
         ' Unlike the other handlers, this one sets the name text directly instead of using the
         ' button's caption. Changing Button13's text will not change the name shown here.
         help.Text = "Multiplies the number by a factor of a thousand."
-        ToolTip1.Text = "Kilo"
+        KeyNameLabel.Text = "Kilo"
     End Sub
 
     Private Sub Button11_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Button11.MouseMove
         ' The name is hard-coded here as well, so Button11's caption and the shown name can
         ' differ.
         help.Text = "Multiplies the number by a factor of a hundred."
-        ToolTip1.Text = "Hecto"
+        KeyNameLabel.Text = "Hecto"
     End Sub
 
     Private Sub Button16_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Button16.MouseMove

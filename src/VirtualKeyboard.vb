@@ -109,9 +109,9 @@ Partial Public Class VirtualKeyboard
     Dim _isDragging As Boolean
     Dim _dragOffsetX As Integer
     Dim _dragOffsetY As Integer
-    Const ExtraStyleMask As Integer = &H20000
+    Const CS_DROPSHADOW As Integer = &H20000
     Dim _singlishConverter As ConvertSinglish
-    Dim _officeAutomation As Office
+    Dim _office As Office
     Public officeFont, unicodeFont As Font
 
     ''' <summary>
@@ -124,7 +124,7 @@ Partial Public Class VirtualKeyboard
         ' Each window owns its own converter and office link; nothing here shares them between
         ' instances.
         _singlishConverter = New ConvertSinglish
-        _officeAutomation = New Office
+        _office = New Office
         ' The font for legacy office text is built from stored name, size, style, unit and
         ' charset. The charset goes through CByte, so a stored value outside 0 to 255 throws
         ' OverflowException and the form is never built. CType does not range-check the style or

@@ -29,7 +29,7 @@ Module Bar
     ' Keys typed in the bar's box, as the hook reports them.
     Sub Type(ByVal bar As Pencil, ByVal keys As String)
         For Each key In keys
-            bar.K.PreFilterMessage(Message.Create(bar.txtMain.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero))
+            bar.KeyboardHook.PreFilterMessage(Message.Create(bar.txtMain.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero))
         Next
     End Sub
 
@@ -58,7 +58,7 @@ Module Bar
     Function Fresh() As Pencil
         Dim bar = Shown()
         My.Settings.Reload()
-        bar.check = My.Settings.Unicode
+        bar.outputEncoding = My.Settings.Unicode
         bar.modeIndicator.Text = "අ"
         bar.displaySecondary.Text = ""
         bar.displayMain.Text = ""

@@ -4,7 +4,7 @@ Public Class BarTests
     Public Sub BarLoadsWithoutError()
         Using bar As New Pencil()
             Raise(bar, "OnLoad", EventArgs.Empty)
-            bar.K.DiposeHook()
+            bar.KeyboardHook.DisposeHook()
             Assert.Equal(bar.engList.Length, bar.list.Length)
         End Using
     End Sub
@@ -14,7 +14,7 @@ Public Class BarTests
     <Fact>
     Public Sub TypedWordIsConvertedAndCommitted()
         Dim bar = Fresh()
-        bar.check = My.Settings.ASCII
+        bar.outputEncoding = My.Settings.ASCII
         TypeInBox(bar, "amma")
         Tick(bar)
         Assert.Equal("wuau", bar.displaySuggest.Text)
@@ -42,7 +42,7 @@ Public Class BarTests
     <Fact>
     Public Sub AsciiCommitTypesFixedUpCodes()
         Dim bar = Fresh()
-        bar.check = My.Settings.ASCII
+        bar.outputEncoding = My.Settings.ASCII
         TypeInBox(bar, "rupa ")
         Tick(bar)
         Assert.Equal("rem ", bar.txtMain.Text)

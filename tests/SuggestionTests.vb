@@ -26,7 +26,7 @@ Public Class SuggestionTests
     <Fact>
     Public Sub AsciiModeReadsTheFmList()
         Dim bar = Fresh()
-        bar.check = My.Settings.ASCII
+        bar.outputEncoding = My.Settings.ASCII
         Type(bar, "kiri")
         Tick(bar)
         Assert.Equal({"lsrs", "lsrsn;a"}, Slots(bar))

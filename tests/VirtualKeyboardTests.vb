@@ -16,7 +16,7 @@ Public Class VirtualKeyboardTests
     ' A key typed into the box shows its Sinhala in the preview and reaches the bar's buffer.
     <Fact>
     Public Sub TypedKeyShowsPreviewAndReachesBar()
-        My.Forms.Pencil.check = My.Settings.Unicode
+        My.Forms.Pencil.outputEncoding = My.Settings.Unicode
         vk.InputBox.Text = "amma"
         Assert.Equal("අම්ම", vk.PreviewLabel.Text)
         Assert.Equal("amma", My.Forms.Pencil.displaySecondary.Text)

@@ -11,7 +11,7 @@ Public Class Keyboard
         Application.AddMessageFilter(Me)
     End Sub
 
-    Public Sub DiposeHook()
+    Public Sub DisposeHook()
         Application.RemoveMessageFilter(Me)
     End Sub
 
