@@ -19,7 +19,7 @@ Public Class About2
         Try
             System.Diagnostics.Process.Start("http://project.example/pencil/")
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show("No browser detected - Go to my software's page manually", "Oops")
+            MessageBox.Show("No browser detected - Go to my software's page manually", "Oops")
         End Try
     End Sub
 
@@ -28,7 +28,7 @@ Public Class About2
         Try
             System.Diagnostics.Process.Start("mailto:translations@mail.example?Subject=Pencil in your language")
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show("No mail program detected - Write to translations@mail.example manually", "Oops")
+            MessageBox.Show("No mail program detected - Write to translations@mail.example manually", "Oops")
         End Try
 
     End Sub
@@ -56,24 +56,16 @@ Public Class About2
     'this is the form load event handler procedure
     Private Sub About2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'get "secondary" screen to screen available
-        Dim targetXPosition As Integer
         ' Not enough room right of Pencil, so sit 5 px to its left. Example: width 1920,
         ' X 1500, width 300 leaves 120 < 512, so X = 1500 - 517 = 983.
         If (Screen.PrimaryScreen.Bounds.Width - (Pencil.Location.X + Pencil.Width) < Width) Then
-            targetXPosition = Pencil.Location.X - (Width + 5)
-            Me.Location = New Point(targetXPosition, GetTargetTop())
+            Me.Location = New Point(Pencil.Location.X - (Width + 5), GetTargetTop())
         Else
-            targetXPosition = Pencil.Location.X + Pencil.Width + 5
-            Me.Location = New Point(targetXPosition, GetTargetTop())
+            Me.Location = New Point(Pencil.Location.X + Pencil.Width + 5, GetTargetTop())
         End If
 
         'show version number (that appear also in the assemblyinfo)
-        Dim Build As String
-        Build = Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString()
-
-
-        'display the version 
-        VersionLabel.Text = Build
+        VersionLabel.Text = Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString()
 
         ' Shown here so the fade is visible. The loop blocks the UI thread, so Refresh repaints
         ' each step.
@@ -109,9 +101,9 @@ Public Class About2
 
     Private Sub SiteButton_Click(sender As Object, e As System.EventArgs) Handles SiteButton.Click
         Try
-            Dim startinfo As System.Diagnostics.Process = System.Diagnostics.Process.Start("http://wiki.project.example/wiki/Pencil")
+            System.Diagnostics.Process.Start("http://wiki.project.example/wiki/Pencil")
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show("No browser detected - Go to my software's page manually", "Oops")
+            MessageBox.Show("No browser detected - Go to my software's page manually", "Oops")
         End Try
     End Sub
 End Class

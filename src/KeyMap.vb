@@ -99,9 +99,7 @@ Public Class KeyMap
     Private Sub showKeyMaps(sender As System.Object, e As System.EventArgs) Handles SettingsButton.Click
         Settings.KeyMapPanel.Visible = True
         Settings.FirstButton.Text = "Define Keymap"
-        Dim selectionDialog As DialogResult
-
-        selectionDialog = Settings.ShowDialog()
+        Settings.ShowDialog()
 
 
     End Sub

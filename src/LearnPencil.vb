@@ -62,7 +62,7 @@ Public Class LearnPencil
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' _images holds six slides, so imageindex 0 to 5 stays a valid index for the tick that
         ' follows.
-        If imageindex < 6 Then
+        If imageindex < _images.Length Then
             targetX = 0
             Timer1.Start()
         Else
@@ -72,11 +72,11 @@ Public Class LearnPencil
                 Threading.Thread.Sleep(30)
             Next
             Me.Close()
-            Me.Visible = 0
+            Me.Visible = False
             Settings.ShowDialog()
 
         End If
-        If imageindex = 5 Then Button1.Text = "Finish"
+        If imageindex = _images.Length - 1 Then Button1.Text = "Finish"
     End Sub
 
     ''' <summary>

@@ -141,7 +141,7 @@ Partial Public Class Pencil
     End Sub
 
     Private Sub UpdateMenuCheck()
-        If getForegroundWindowTitle() = Me.Text Or getForegroundWindowTitle() = My.Forms.KeyMap.Text Or getForegroundWindowTitle() = My.Forms.VirtualKeyboard.Text Or getForegroundWindowTitle() = My.Forms.KeymapTips.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Then
+        If getForegroundWindowTitle() = Me.Text Or getForegroundWindowTitle() = My.Forms.KeyMap.Text Or getForegroundWindowTitle() = My.Forms.VirtualKeyboard.Text Or getForegroundWindowTitle() = My.Forms.KeymapTips.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Then
             If fsh.checkMenu Then
                 fsh.checkMenu = False
             End If
@@ -170,7 +170,7 @@ Partial Public Class Pencil
                     Else
                         ' If one of this program's own windows has focus, the form goes back to
                         ' its default place only when txtMain is empty.
-                        If getForegroundWindowTitle() = Me.Text Or getForegroundWindowTitle() = My.Forms.KeyMap.Text Or getForegroundWindowTitle() = My.Forms.VirtualKeyboard.Text Or getForegroundWindowTitle() = My.Forms.KeymapTips.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Then
+                        If getForegroundWindowTitle() = Me.Text Or getForegroundWindowTitle() = My.Forms.KeyMap.Text Or getForegroundWindowTitle() = My.Forms.VirtualKeyboard.Text Or getForegroundWindowTitle() = My.Forms.KeymapTips.Text Or getForegroundWindowTitle() = My.Forms.Settings.Text Then
                             If txtMain.Text = "" Then
                                 setDefaultLocation()
                             End If

@@ -1,6 +1,5 @@
 Imports System.Runtime.InteropServices
 Imports System.Text
-Imports System.Threading
 
 Partial Public Class Pencil
     Inherits System.Windows.Forms.Form
@@ -69,10 +68,10 @@ Partial Public Class Pencil
 
             ' These offsets are still in the caret window's client coordinates. ClientToScreen
             ' converts them next, so the order cannot be swapped.
-            _caretLocation.X = CInt(_caretInfo.rcCaret.Left) + 10
-            _caretLocation.Y = CInt(_caretInfo.rcCaret.Bottom) + 25
+            _caretLocation.X = _caretInfo.rcCaret.Left + 10
+            _caretLocation.Y = _caretInfo.rcCaret.Bottom + 25
 
-            Dim result = ClientToScreen(_caretInfo.hwndCaret, _caretLocation)
+            ClientToScreen(_caretInfo.hwndCaret, _caretLocation)
 
         Catch
         End Try
@@ -83,7 +82,7 @@ Partial Public Class Pencil
         ' GetGUIThreadInfo requires cbSize to be set before the call. Passing thread 0 asks about
         ' the foreground thread.
         _caretInfo.cbSize = CUInt(Marshal.SizeOf(_caretInfo))
-        Dim result As Boolean = GetGUIThreadInfo(0, _caretInfo)
+        GetGUIThreadInfo(0, _caretInfo)
     End Sub
 
 
@@ -91,13 +90,12 @@ Partial Public Class Pencil
         Dim windowHandle As Integer = 0
         Dim windowTitle As New StringBuilder(256)
         windowHandle = CInt(GetForegroundWindow())
-        Dim threadId, currentThreadId, processId As UInteger
+        Dim processId As UInteger
 
         ' A foreground window with no title yields an empty name, which autoAdjust treats like
         ' this app's own process.
         If GetWindowText(windowHandle, windowTitle, 256) > 0 Then
-            threadId = GetWindowThreadProcessId(windowHandle, processId)
-            currentThreadId = CUInt(Thread.CurrentThread.ManagedThreadId)
+            GetWindowThreadProcessId(windowHandle, processId)
             Return Process.GetProcessById(CInt(processId)).ProcessName
         Else
             Return String.Empty
@@ -365,8 +363,7 @@ Partial Public Class Pencil
 #End Region
 
 #Region "Miniview ON/OFF"
-    Public Sub translatorStatus( _
-                                    )
+    Public Sub translatorStatus()
         textView.Text = ""
         language_Detected.Text = ""
         language_DetectedByTranslate.Text = ""
@@ -394,15 +391,15 @@ Partial Public Class Pencil
 
 
                     ' Turning off loads the .cur cursor, while turning on loads the animated .ani
-                    ' one, both in place of the system I-beam (32513). A file that does not load
+                    ' one, both in place of the system I-beam. A file that does not load
                     ' gives no cursor, and the message below says so.
                     Dim cursorPath As String = Application.StartupPath & "\pencil.cur"
                     Dim cursorHandle As Integer = LoadCursorFromFile(cursorPath)
                     If cursorHandle = 0 Then Throw New IO.FileNotFoundException(cursorPath)
-                    Dim result As Integer = SetSystemCursor(cursorHandle, 32513)
+                    SetSystemCursor(cursorHandle, IDC_IBEAM)
 
                 Catch ex As Exception
-                    Dim result30 As DialogResult = MessageBox.Show("Can't find the mouse cursor file in your Pencil directory.")
+                    MessageBox.Show("Can't find the mouse cursor file in your Pencil directory.")
                 End Try
             End If
         Else
@@ -423,9 +420,9 @@ Partial Public Class Pencil
                     Dim cursorPath As String = Application.StartupPath & "\pencil.ani"
                     Dim cursorHandle As Integer = LoadCursorFromFile(cursorPath)
                     If cursorHandle = 0 Then Throw New IO.FileNotFoundException(cursorPath)
-                    Dim result As Integer = SetSystemCursor(cursorHandle, 32513)
+                    SetSystemCursor(cursorHandle, IDC_IBEAM)
                 Catch ex As Exception
-                    Dim result30 As DialogResult = MessageBox.Show("Can't find the mouse cursor file in your Pencil directory.")
+                    MessageBox.Show("Can't find the mouse cursor file in your Pencil directory.")
 
                 End Try
             End If
@@ -456,7 +453,7 @@ Partial Public Class Pencil
 
             ' The system cursor is reset to the .cur file whether or not watching was on.
             Dim path As String = Application.StartupPath & "\pencil.cur"
-            Dim result As Integer = SetSystemCursor(LoadCursorFromFile(path), 32631)
+            SetSystemCursor(LoadCursorFromFile(path), 32631)
 
         Catch ex As Exception
 
