@@ -115,6 +115,8 @@ Partial Public Class Pencil
     ''' next tick starts again from the first step.
     ''' </summary>
     Private Sub OnUpdateTick(sender As Object, e As EventArgs) Handles miniTimer.Tick
+        ' SendWait lets this timer tick while the commit types; that tick leaves the commit alone.
+        If _isTyping Then Exit Sub
         Try
             UpdateLabelVisibility()
             CommitSuggestion()
